@@ -37,7 +37,7 @@ Partial Public NotInheritable Class MainForm
     Public _internetAddress As String
     Public _lastResult As String
     Public _lastError As String
-    Public _connection As OleDbConnection = New OleDbConnection()
+    Public _connection As OleDbConnection
     Dim _pingers As Dictionary(Of String, Ping) = New Dictionary(Of String, Ping)()
     Public _reader As OleDbDataReader
     Private Dad As OleDbDataAdapter
@@ -56,6 +56,12 @@ Partial Public NotInheritable Class MainForm
     Dim DockerThread As Thread
     Private AnonymousPipeServerStream1 As AnonymousPipeServerStream
     Private PiperForFastDataCollector As String
+    ''' <summary>
+    ''' True when the program runs with the Windows administrator role; the pages load their data
+    ''' only then. Set in MainForm_Load.
+    ''' </summary>
+    Public HasAdminRights As Boolean
+    Public Poli As String
 
     ''' <summary>
     ''' This event is created unsignalled, so a wait on it blocks until Set is called. It then
@@ -316,5 +322,86 @@ Partial Public NotInheritable Class MainForm
         Public _address As String
         Public _description As String
     End Structure
+
+    ''' <summary>
+    ''' The connection states that GetConnectionState tells apart. Nested here, so inside MainForm
+    ''' the name hides the Windows Forms CheckState enumeration.
+    ''' </summary>
+    Public Enum CheckState
+        Connected
+        NoNetwork
+        NoGateway
+        NoInternet
+    End Enum
+
+    Private Sub MainForm_Load(sender As Object, e As EventArgs)
+        Dim language As Integer = LanguageManager.LoadSavedLanguage()
+        LanguageManager._selectedLanguage = language
+        LanguageManager.ApplyLanguage(Me, language)
+        HasAdminRights = New System.Security.Principal.WindowsPrincipal(System.Security.Principal.WindowsIdentity.GetCurrent()).IsInRole(System.Security.Principal.WindowsBuiltInRole.Administrator)
+        RefreshStatus()
+        FetchPublicIp()
+    End Sub
+
+    Private Sub Button_Refresh_Click(sender As Object, e As EventArgs) Handles Button_Refresh.Click
+        RefreshStatus()
+        FetchPublicIp()
+    End Sub
+
+    ''' <summary>
+    ''' NoNetwork when no interface is up, NoGateway when no interface that is up has a gateway,
+    ''' NoInternet when the ping address (AppConfig.PingHost) does not answer, else Connected.
+    ''' </summary>
+    Friend Function GetConnectionState() As CheckState
+        Dim upInterfaces As List(Of NetworkInterface) = NetworkInterface.GetAllNetworkInterfaces().Where(Function(adapter) adapter.OperationalStatus = OperationalStatus.Up).ToList()
+        If upInterfaces.Count = 0 Then
+            Return CheckState.NoNetwork
+        End If
+        If Not upInterfaces.Any(Function(adapter) adapter.GetIPProperties().GatewayAddresses.Count > 0) Then
+            Return CheckState.NoGateway
+        End If
+        Try
+            Using pinger As New Ping()
+                If pinger.Send(AppConfig.PingHost, 2000).Status = IPStatus.Success Then
+                    Return CheckState.Connected
+                End If
+            End Using
+        Catch ex As PingException
+        Catch ex As SocketException
+        End Try
+        Return CheckState.NoInternet
+    End Function
+
+    ''' <summary>
+    ''' Local check: a network adapter is up.
+    ''' </summary>
+    Private Function IsFirstCheckOk() As Boolean
+        Return NetworkInterface.GetIsNetworkAvailable()
+    End Function
+
+    ''' <summary>
+    ''' Local check: this machine's name resolves to an address.
+    ''' </summary>
+    Private Function IsSecondCheckOk() As Boolean
+        Try
+            Return Dns.GetHostAddresses(Dev_Name).Length > 0
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Shows level 0, 1 or 2 on the picture box with the green, orange or red icon's image.
+    ''' </summary>
+    Private Sub SetStatusLevel(ByVal target As PictureBox, ByVal level As Integer)
+        Select Case level
+            Case 0
+                target.Image = PictureBox_Green.Image
+            Case 1
+                target.Image = PictureBox_Orange.Image
+            Case Else
+                target.Image = PictureBox_Red.Image
+        End Select
+    End Sub
 
 End Class

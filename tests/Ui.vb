@@ -1,0 +1,58 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs window work as the program does: on a thread of its own with a Windows Forms message
+''' loop. My.Forms' default instances belong to the thread that asks for them, so each Run starts
+''' with a new main window.
+''' </summary>
+Friend Module Ui
+
+    Friend ReadOnly LanguageFile As String = Application.StartupPath & StringResources.acl(616332965)
+
+    Friend Sub Run(ByVal action As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim worker As New Thread(
+            Sub()
+                Try
+                    SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                    action()
+                Catch ex As Exception
+                    failure = ExceptionDispatchInfo.Capture(ex)
+                Finally
+                    For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        form.Dispose()
+                    Next
+                End Try
+            End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>Pumps the message loop until the condition holds.</summary>
+    Friend Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim deadline As DateTime = DateTime.Now.AddSeconds(seconds)
+        While Not condition()
+            If DateTime.Now > deadline Then Throw New TimeoutException("condition not met")
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Shows the main window and waits until its connection check and public IP are in.</summary>
+    Friend Function ShowMainForm() As MainForm
+        If File.Exists(LanguageFile) Then File.Delete(LanguageFile)
+        Dim home As MainForm = My.Forms.MainForm
+        home.Show()
+        WaitFor(Function() home.PictureBox_IconGeneralInfo.Image IsNot Nothing AndAlso home.Label_PublicIp.Text <> "")
+        Return home
+    End Function
+
+    ''' <summary>Names the state icons that are showing.</summary>
+    Friend Function VisibleIcons(ByVal home As MainForm) As String
+        Return String.Join(" ", {home.PictureBox_Green, home.PictureBox_Orange, home.PictureBox_Red, home.PictureBox_Checking, home.PictureBox_Offline}.Where(Function(icon) icon.Visible).Select(Function(icon) icon.Name))
+    End Function
+
+End Module
