@@ -404,4 +404,20 @@ Partial Public NotInheritable Class MainForm
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Opens a page in Panel1 by the steps the pages' own error paths take.
+    ''' </summary>
+    Friend Sub OpenPage(ByVal page As Form)
+        Panel1.Controls.Clear()
+        page.TopLevel = False
+        page.Dock = DockStyle.Fill
+        page.FormBorderStyle = FormBorderStyle.None
+        Panel1.Controls.Add(page)
+        page.Show()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        OpenPage(New OptionsForm())
+    End Sub
+
 End Class

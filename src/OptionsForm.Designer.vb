@@ -48,4 +48,27 @@ Partial Class OptionsForm
     Private PictureBox2 As System.Windows.Forms.PictureBox
     Private Label15 As System.Windows.Forms.Label
 
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.SuspendLayout()
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6"})
+        Me.ComboBox1.Location = New System.Drawing.Point(24, 24)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(240, 24)
+        '
+        'OptionsForm
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(1200, 600)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Name = "OptionsForm"
+        Me.ResumeLayout(False)
+    End Sub
+
 End Class

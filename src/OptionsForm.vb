@@ -40,4 +40,27 @@ Public NotInheritable Class OptionsForm
         AddHandler Load, AddressOf OptionsForm_Load
     End Sub
 
+    ''' <summary>
+    ''' Applies the saved language as the other pages do and selects it in ComboBox1; only then is
+    ''' the choice handler attached, so that showing the page saves nothing.
+    ''' </summary>
+    Private Sub OptionsForm_Load(sender As Object, e As EventArgs)
+        Dim language As Integer = LanguageManager.LoadSavedLanguage()
+        LanguageManager._selectedLanguage = language
+        LanguageManager.ApplyLanguage(Me, language)
+        ComboBox1.SelectedIndex = language
+        AddHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
+    End Sub
+
+    ''' <summary>
+    ''' Saves the chosen language and switches the main window and this page to it; pages opened
+    ''' later read the saved choice at their Load.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+        Language = ComboBox1.Text
+        LanguageManager.SaveLanguage(ComboBox1.SelectedIndex)
+        LanguageManager.ApplyLanguage(MainForm, ComboBox1.SelectedIndex)
+        LanguageManager.ApplyLanguage(Me, ComboBox1.SelectedIndex)
+    End Sub
+
 End Class

@@ -32,21 +32,23 @@ Public Class LanguageManagerTests
 
     <Fact>
     Public Sub TranslateControlSwitchesKeysAndListItemsAndLeavesMinusOneAlone()
-        Dim panel As New Panel()
-        Dim caption As New Label() With {.Text = "616404088"}
-        Dim list As New ListBox()
-        list.Items.AddRange(New Object() {"616406994", "not a key"})
-        panel.Controls.AddRange(New Control() {caption, list})
+        Ui.Run(Sub()
+                   Dim panel As New Panel()
+                   Dim caption As New Label() With {.Text = "616404088"}
+                   Dim list As New ListBox()
+                   list.Items.AddRange(New Object() {"616406994", "not a key"})
+                   panel.Controls.AddRange(New Control() {caption, list})
 
-        LanguageManager._selectedLanguage = -1
-        LanguageManager.TranslateControl(panel)
-        Assert.Equal("616404088", caption.Text)
-        Assert.Equal("616406994", list.Items(0))
+                   LanguageManager._selectedLanguage = -1
+                   LanguageManager.TranslateControl(panel)
+                   Assert.Equal("616404088", caption.Text)
+                   Assert.Equal("616406994", list.Items(0))
 
-        LanguageManager._selectedLanguage = 3
-        LanguageManager.TranslateControl(panel)
-        Assert.Equal("616404072", caption.Text)
-        Assert.Equal({"616406944", "not a key"}, list.Items.Cast(Of String)().ToArray())
+                   LanguageManager._selectedLanguage = 3
+                   LanguageManager.TranslateControl(panel)
+                   Assert.Equal("616404072", caption.Text)
+                   Assert.Equal({"616406944", "not a key"}, list.Items.Cast(Of String)().ToArray())
+               End Sub)
     End Sub
 
     <Theory>
@@ -55,11 +57,13 @@ Public Class LanguageManagerTests
     <InlineData(0, RightToLeft.No, False)>
     <InlineData(-1, RightToLeft.No, False)>
     Public Sub ApplyLanguageLaysOutFiveAndSixRightToLeft(ByVal index As Integer, ByVal direction As RightToLeft, ByVal mirrored As Boolean)
-        Using form As New Form() With {.RightToLeft = RightToLeft.Yes, .RightToLeftLayout = Not mirrored}
-            LanguageManager.ApplyLanguage(form, index)
-            Assert.Equal(direction, form.RightToLeft)
-            Assert.Equal(mirrored, form.RightToLeftLayout)
-        End Using
+        Ui.Run(Sub()
+                   Dim form As New Form() With {.RightToLeft = RightToLeft.Yes, .RightToLeftLayout = Not mirrored}
+                   LanguageManager.ApplyLanguage(form, index)
+                   Assert.Equal(direction, form.RightToLeft)
+                   Assert.Equal(mirrored, form.RightToLeftLayout)
+                   form.Dispose()
+               End Sub)
     End Sub
 
 End Class

@@ -1,33 +1,52 @@
+Imports System.Collections.Concurrent
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
 ''' <summary>
-''' Runs window work as the program does: on a thread of its own with a Windows Forms message
-''' loop. My.Forms' default instances belong to the thread that asks for them, so each Run starts
+''' Runs window work as the program does: on one thread with a Windows Forms message loop. Mono
+''' sends every posted continuation to the thread that first made a synchronization context, and
+''' My.Forms' default instances belong to the thread that asks for them, so all window work of the
+''' tests goes to one thread; each Run ends by disposing the open windows, so the next one starts
 ''' with a new main window.
 ''' </summary>
 Friend Module Ui
 
     Friend ReadOnly LanguageFile As String = Application.StartupPath & StringResources.acl(616332965)
+    Private ReadOnly Jobs As New Lazy(Of BlockingCollection(Of Action))(AddressOf StartWorker)
+
+    Private Function StartWorker() As BlockingCollection(Of Action)
+        Dim queue As New BlockingCollection(Of Action)()
+        Dim worker As New Thread(
+            Sub()
+                SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                For Each job As Action In queue.GetConsumingEnumerable()
+                    job()
+                Next
+            End Sub) With {.IsBackground = True}
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        Return queue
+    End Function
 
     Friend Sub Run(ByVal action As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
-        Dim worker As New Thread(
-            Sub()
-                Try
-                    SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-                    action()
-                Catch ex As Exception
-                    failure = ExceptionDispatchInfo.Capture(ex)
-                Finally
-                    For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        form.Dispose()
-                    Next
-                End Try
-            End Sub)
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        worker.Join()
+        Using done As New ManualResetEventSlim()
+            Jobs.Value.Add(
+                Sub()
+                    Try
+                        action()
+                    Catch ex As Exception
+                        failure = ExceptionDispatchInfo.Capture(ex)
+                    Finally
+                        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                            form.Dispose()
+                        Next
+                        Application.DoEvents()
+                        done.Set()
+                    End Try
+                End Sub)
+            done.Wait()
+        End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
