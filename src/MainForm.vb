@@ -420,4 +420,8 @@ Partial Public NotInheritable Class MainForm
         OpenPage(New OptionsForm())
     End Sub
 
+    Private Sub Button_OpenBatteryCalculator_Click(sender As Object, e As EventArgs) Handles Button_OpenBatteryCalculator.Click
+        OpenPage(New SystemInfoForm2())
+    End Sub
+
 End Class

@@ -37,9 +37,9 @@ Public NotInheritable Class SystemInfoForm2
                 MainForm.HeaderLabel.Text = ""
         End Select
 
-        ' Data is loaded and tooltips are set only when MainForm.EnabledTT is True. Otherwise the
+        ' Data is loaded and tooltips are set only when MainForm.HasAdminRights is True. Otherwise the
         ' page shows nothing and the options page replaces it.
-        If MainForm.EnabledTT Then
+        If MainForm.HasAdminRights Then
 
             ' OwnerDraw is set to True below, so the bubbles are drawn by Toolbubble through the
             ' Draw handler attached further down.
@@ -1221,7 +1221,7 @@ ThirdPart:
 
     ''' <summary>
     ''' Colors MainForm's status labels red, sets their text for the current language and, if an
-    ''' application window is active, replaces MainForm.ContentPanel with a new OptionsForm.
+    ''' application window is active, replaces MainForm.Panel1 with a new OptionsForm.
     ''' </summary>
     Private Sub ShowOptionsPanel()
         MainForm.StatusCaptionLabel.ForeColor = Color.Red
@@ -1270,7 +1270,7 @@ ThirdPart:
         ' When the application has no active window, for example when another program has focus,
         ' the labels are updated but the content panel is left as it is.
         If Form.ActiveForm IsNot Nothing Then
-            MainForm.ContentPanel.Controls.Clear()
+            MainForm.Panel1.Controls.Clear()
             Dim optionsPage As New OptionsForm()
             optionsPage.Dock = DockStyle.Fill
             ' A Form must have TopLevel = False before it can be added to another control's
@@ -1278,7 +1278,7 @@ ThirdPart:
             optionsPage.TopLevel = False
             optionsPage.TopMost = True
             optionsPage.FormBorderStyle = FormBorderStyle.None
-            MainForm.ContentPanel.Controls.Add(optionsPage)
+            MainForm.Panel1.Controls.Add(optionsPage)
             optionsPage.Show()
         End If
     End Sub
