@@ -74,4 +74,24 @@ Friend Module Ui
         Return String.Join(" ", {home.PictureBox_Green, home.PictureBox_Orange, home.PictureBox_Red, home.PictureBox_Checking, home.PictureBox_Offline}.Where(Function(icon) icon.Visible).Select(Function(icon) icon.Name))
     End Function
 
+    ''' <summary>
+    ''' Answers every message box that the action opens with the given result and returns their
+    ''' messages, in order (Mono's message box keeps its message in msgbox_text).
+    ''' </summary>
+    Friend Function AnswerMessageBoxes(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)()
+        Using watcher As New System.Windows.Forms.Timer() With {.Interval = 50}
+            AddHandler watcher.Tick,
+                Sub()
+                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(form) form.GetType().Name = "MessageBoxForm").ToList()
+                        texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                        box.DialogResult = answer
+                    Next
+                End Sub
+            watcher.Start()
+            action()
+        End Using
+        Return texts
+    End Function
+
 End Module
