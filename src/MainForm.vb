@@ -424,4 +424,8 @@ Partial Public NotInheritable Class MainForm
         OpenPage(New SystemInfoForm2())
     End Sub
 
+    Private Sub Button_SearchServices_Click(sender As Object, e As EventArgs) Handles Button_SearchServices.Click
+        OpenPage(New SystemInfoForm())
+    End Sub
+
 End Class

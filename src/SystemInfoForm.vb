@@ -23,26 +23,26 @@ Public Class SystemInfoForm
         LanguageManager._selectedLanguage = nChoice
         LanguageManager.ApplyLanguage(Me, nChoice)
 
-        Home.lblOtimizerTT.ForeColor = Color.Aqua
+        MainForm.HeaderLabel.ForeColor = Color.Aqua
         Dim uptimeText As String
 
         Select Case LanguageManager._selectedLanguage
             Case -1
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396777)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396777)
             Case 0
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396692)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396692)
             Case 1
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396720)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396720)
             Case 2
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396379)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396379)
             Case 3
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396359)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396359)
             Case 4
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396298)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396298)
             Case 5
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396345)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396345)
             Case 6
-                Home.lblOtimizerTT.Text = StringResources.GetString(616396508)
+                MainForm.HeaderLabel.Text = StringResources.GetString(616396508)
         End Select
 
         Select Case LanguageManager._selectedLanguage
@@ -83,7 +83,7 @@ Public Class SystemInfoForm
                 Tips.SetToolTip(NetworkScanButton, StringResources.GetString(616395602))
         End Select
 
-        Home.Poli = String.Empty
+        MainForm.Poli = String.Empty
 
         HardwareIconThree.Visible = False
         HardwareIconFive.Visible = False
@@ -103,9 +103,9 @@ Public Class SystemInfoForm
         CpuOkIcon.Visible = False
         MemoryOkIcon.Visible = False
 
-        If Not Home.Internet Then
-            Home.lblOtimizerTTips.Text = StringResources.GetString(616395545)
-            Home.lblToolsTTips.Text = StringResources.GetString(616395530)
+        If Not MainForm.HasAdminRights Then
+            MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
+            MainForm.StatusHintLabel.Text = StringResources.GetString(616395530)
             ShowInternetWarning()
             Exit Sub
         End If
@@ -1391,58 +1391,58 @@ Public Class SystemInfoForm
     End Sub
 
     Private Sub ShowInternetWarning()
-        Home.lblOtimizerOT.ForeColor = Color.Red
-        Home.lblOtimizerTTips.ForeColor = Color.Red
-        Home.lblToolsTTips.ForeColor = Color.Red
+        MainForm.StatusCaptionLabel.ForeColor = Color.Red
+        MainForm.StatusTextLabel.ForeColor = Color.Red
+        MainForm.StatusHintLabel.ForeColor = Color.Red
 
         Select Case LanguageManager._selectedLanguage
             Case -1
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375741)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616395545)
-                Home.lblToolsTTips.Text = StringResources.GetString(616375718)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375741)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375718)
             Case 0
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375409)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616375322)
-                Home.lblToolsTTips.Text = StringResources.GetString(616375311)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375409)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375322)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375311)
             Case 1
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375508)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616375536)
-                Home.lblToolsTTips.Text = StringResources.GetString(616375523)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375508)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375536)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375523)
             Case 2
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375475)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616376159)
-                Home.lblToolsTTips.Text = StringResources.GetString(616376133)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375475)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616376159)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616376133)
             Case 3
-                Home.lblOtimizerOT.Text = StringResources.GetString(616376083)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616376096)
-                Home.lblToolsTTips.Text = StringResources.GetString(616376271)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616376083)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616376096)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616376271)
             Case 4
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375888)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616375929)
-                Home.lblToolsTTips.Text = StringResources.GetString(616375912)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375888)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375929)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375912)
             Case 5
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375827)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616375852)
-                Home.lblToolsTTips.Text = StringResources.GetString(616376013)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375827)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375852)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616376013)
             Case 6
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375946)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616375981)
-                Home.lblToolsTTips.Text = StringResources.GetString(616374600)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375946)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375981)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616374600)
             Case Else
-                Home.lblOtimizerOT.Text = StringResources.GetString(616375741)
-                Home.lblOtimizerTTips.Text = StringResources.GetString(616395545)
-                Home.lblToolsTTips.Text = StringResources.GetString(616375718)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375741)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375718)
         End Select
 
         If ActiveForm IsNot Nothing Then
-            Home.Panel1.Controls.Clear()
+            MainForm.Panel1.Controls.Clear()
             Dim ToolsOpt As New OptionsForm With {
             .Dock = DockStyle.Fill,
             .TopLevel = False,
             .TopMost = True,
             .FormBorderStyle = FormBorderStyle.None
             }
-            Home.Panel1.Controls.Add(ToolsOpt)
+            MainForm.Panel1.Controls.Add(ToolsOpt)
             ToolsOpt.Show()
         End If
     End Sub
