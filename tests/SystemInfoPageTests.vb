@@ -57,14 +57,18 @@ Public Module SystemInfoPageJobs
     End Sub
 
     ''' <summary>
-    ''' Opens the page from the main window. Mono's Form hands an exception from Load to
-    ''' Application.ThreadException (with no handler it closes every window): it is kept here.
+    ''' Opens the page from the main window and runs the job on it. Mono's Form hands an exception
+    ''' from Load to Application.ThreadException (with no handler it closes every window): it is
+    ''' kept here.
     ''' </summary>
-    Private Function OpenPage(ByVal home As MainForm) As SystemInfoForm
-        AddHandler Application.ThreadException, Sub(sender, e) LoadFailures.Add(e.Exception)
-        home.Button_SearchServices.PerformClick()
-        Return home.Panel1.Controls.OfType(Of SystemInfoForm)().Single()
-    End Function
+    Private Sub OnPage(ByVal job As Action(Of MainForm, SystemInfoForm))
+        Ui.Run(Sub()
+                   Dim home As MainForm = Ui.ShowMainForm()
+                   AddHandler Application.ThreadException, Sub(sender, e) LoadFailures.Add(e.Exception)
+                   home.Button_SearchServices.PerformClick()
+                   job(home, home.Panel1.Controls.OfType(Of SystemInfoForm)().Single())
+               End Sub)
+    End Sub
 
     Private Function Log(ByVal page As SystemInfoForm) As String()
         Return page.LogListBox.Items.Cast(Of String)().ToArray()
@@ -72,17 +76,16 @@ Public Module SystemInfoPageJobs
 
     ''' <summary>
     ''' WMI (uptime, CPU) and the system-drive name are hidden: the captions show their error
-    ''' texts; the ping fails; the disk-space score's system drive throws, ending Load.
+    ''' texts. The ping throws into its Catch (neither ping icon shows; its log line is cleared
+    ''' before the last one), and the health score's system drive throws, ending Load.
     ''' </summary>
     Public Sub LoadShowsCaptionsMemoryAdaptersAndEndsInTheDriveCheck()
-        Ui.Run(Sub()
-                   Dim home As MainForm = Ui.ShowMainForm()
-                   Dim page As SystemInfoForm = OpenPage(home)
+        OnPage(Sub(home, page)
                    Assert.True(page.Visible)
                    Assert.Equal(Color.Aqua, home.HeaderLabel.ForeColor)
                    Assert.Equal({"616396777", "616391420", "616394354", "616391420", "616390106"}, {home.HeaderLabel.Text, page.CaptionLabelOne.Text, page.CaptionLabelTwo.Text, page.DetailLabel.Text, page.MemoryLabel.Text})
                    Assert.Equal({"616390555", "616390555", "61639039110.77.0.1"}, page.NetworkListBox.Items.Cast(Of String)().ToArray())
-                   Assert.Equal({True, True, False, False}, {page.HardwareIconOne.Visible, page.HardwareIconThree.Visible, page.PingOkIcon.Visible, page.StatusIconTwo.Visible})
+                   Assert.Equal({True, True, False, False, False}, {page.HardwareIconOne.Visible, page.HardwareIconThree.Visible, page.PingOkIcon.Visible, page.ErrorIcon.Visible, page.StatusIconTwo.Visible})
                    Assert.Equal({"616394339"}, Log(page))
                    Assert.IsType(Of ArgumentException)(Assert.Single(LoadFailures))
                    Assert.Contains("SystemInfoForm.VerifyHumanMemoryToday", LoadFailures(0).StackTrace)
@@ -90,8 +93,7 @@ Public Module SystemInfoPageJobs
     End Sub
 
     Public Sub DiagnosticsLogsItsError()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    page.DiagnosticsButton.PerformClick()
                    Assert.Equal({"616386561"}, Log(page))
                End Sub)
@@ -99,8 +101,7 @@ Public Module SystemInfoPageJobs
 
     ''' <summary>The designer hides the process-list button; the test shows it to click it.</summary>
     Public Sub ProcessListLogsItsError()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    page.ProcessListButton.Visible = True
                    page.ProcessListButton.PerformClick()
                    Assert.Equal({"616386165"}, Log(page))
@@ -108,8 +109,7 @@ Public Module SystemInfoPageJobs
     End Sub
 
     Public Sub RunCheckLogsEveryProgramItTried()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    page.RunCheckButton.PerformClick()
                    Assert.Equal("616394339", Log(page)(0))
                    Assert.StartsWith("616387133616387152616387284616387196616387284616387103616387277", Log(page)(1))
@@ -118,8 +118,7 @@ Public Module SystemInfoPageJobs
     End Sub
 
     Public Sub OptimizeLogsProcessUptimeAndPrivacyLines()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    page.OptimizeButton.PerformClick()
                    Dim expected As New List(Of String) From {"616376409", "616381425", "616379427", "616378551", "616379140"}
                    If Process.GetProcesses().Length > 150 Then expected.Insert(1, "616382015")
@@ -128,16 +127,14 @@ Public Module SystemInfoPageJobs
     End Sub
 
     Public Sub NetworkScanEndsInTheDriveCheck()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    Assert.Throws(Of ArgumentException)(Sub() page.NetworkScanButton.PerformClick())
                    Assert.Equal({"616381551"}, Log(page))
                End Sub)
     End Sub
 
     Public Sub ClearListEmptiesTheLog()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    Assert.NotEmpty(Log(page))
                    page.ClearListButton.PerformClick()
                    Assert.Empty(Log(page))
@@ -145,8 +142,7 @@ Public Module SystemInfoPageJobs
     End Sub
 
     Public Sub OpenLinkShowsItsMessage()
-        Ui.Run(Sub()
-                   Dim page As SystemInfoForm = OpenPage(Ui.ShowMainForm())
+        OnPage(Sub(home, page)
                    Assert.Equal({"616375797"}, Ui.AnswerMessageBoxes(DialogResult.OK, Sub() page.OpenLinkButton.PerformClick()))
                End Sub)
     End Sub
