@@ -424,4 +424,8 @@ Partial Public NotInheritable Class MainForm
         OpenPage(New SystemInfoForm2())
     End Sub
 
+    Private Sub Button_Troubleshoot_Click(sender As Object, e As EventArgs) Handles Button_Troubleshoot.Click
+        OpenPage(New MainForm2())
+    End Sub
+
 End Class

@@ -12,61 +12,61 @@ Partial Public NotInheritable Class MainForm2
         LanguageManager.ApplyLanguage(Me, intLanguage)
 
         ' The colour is set before the admin check, so it applies in both branches.
-        AppHost.Current.GetMainForm().GetModelLabel().ForeColor = Color.Aqua
+        MainForm.HeaderLabel.ForeColor = Color.Aqua
         ' The cases cover -1 to 6 with no Case Else, so any other value leaves the label text
         ' unchanged.
         Select Case LanguageManager._selectedLanguage
-            Case -1 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365306)
-            Case 0 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365283)
-            Case 1 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365184)
-            Case 2 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365227)
-            Case 3 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365896)
-            Case 4 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365845)
-            Case 5 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616365880)
-            Case 6 : AppHost.Current.GetMainForm().GetModelLabel().Text = StringResources.GetString(616366023)
+            Case -1 : MainForm.HeaderLabel.Text = StringResources.GetString(616365306)
+            Case 0 : MainForm.HeaderLabel.Text = StringResources.GetString(616365283)
+            Case 1 : MainForm.HeaderLabel.Text = StringResources.GetString(616365184)
+            Case 2 : MainForm.HeaderLabel.Text = StringResources.GetString(616365227)
+            Case 3 : MainForm.HeaderLabel.Text = StringResources.GetString(616365896)
+            Case 4 : MainForm.HeaderLabel.Text = StringResources.GetString(616365845)
+            Case 5 : MainForm.HeaderLabel.Text = StringResources.GetString(616365880)
+            Case 6 : MainForm.HeaderLabel.Text = StringResources.GetString(616366023)
         End Select
 
         ' Without admin rights only the error labels and the options panel are set up. Tooltips,
         ' list drawing and both scores are skipped.
-        If Not AppHost.Current.GetMainForm().HasAdminRights Then
+        If Not MainForm.HasAdminRights Then
             ShowErrorState()
         Else
-            AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = String.Empty
-            AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = String.Empty
-            AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = String.Empty
-            AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = String.Empty
-            GetChoiceIconF().Visible = False
-            GetChoiceIconJ().Visible = False
-            GetChoiceIconI().Visible = False
-            GetChoiceIconH().Visible = False
-            GetChoiceIconG().Visible = False
-            GetChoiceIconC().Visible = False
-            GetChoiceIconA().Visible = False
-            GetChoiceIconB().Visible = False
-            GetChoiceIconD().Visible = False
-            GetChoiceIconE().Visible = False
-            GetStatusIconC().Visible = False
-            GetStatusIconE().Visible = False
-            GetStatusIconD().Visible = False
-            GetStatusIconB().Visible = False
-            GetStatusIconA().Visible = False
-            GetFooterIconC().Visible = False
-            GetFooterIconE().Visible = False
-            GetFooterIconD().Visible = False
-            GetFooterIconB().Visible = False
-            GetFooterIconA().Visible = False
-            GetDetailIconF().Visible = False
-            GetDetailIconD().Visible = False
-            GetDetailIconB().Visible = False
-            GetDetailIconE().Visible = False
-            GetDetailIconC().Visible = False
-            GetDetailIcon().Visible = False
+            MainForm.StatusCaptionLabel.Text = String.Empty
+            MainForm.StatusTextLabel.Text = String.Empty
+            MainForm.StatusHintLabel.Text = String.Empty
+            MainForm.StatusTextLabel.Text = String.Empty
+            ChoiceIconF.Visible = False
+            ChoiceIconJ.Visible = False
+            ChoiceIconI.Visible = False
+            ChoiceIconH.Visible = False
+            ChoiceIconG.Visible = False
+            ChoiceIconC.Visible = False
+            ChoiceIconA.Visible = False
+            ChoiceIconB.Visible = False
+            ChoiceIconD.Visible = False
+            ChoiceIconE.Visible = False
+            StatusIconC.Visible = False
+            StatusIconE.Visible = False
+            StatusIconD.Visible = False
+            StatusIconB.Visible = False
+            StatusIconA.Visible = False
+            FooterIconC.Visible = False
+            FooterIconE.Visible = False
+            FooterIconD.Visible = False
+            FooterIconB.Visible = False
+            FooterIconA.Visible = False
+            DetailIconF.Visible = False
+            DetailIconD.Visible = False
+            DetailIconB.Visible = False
+            DetailIconE.Visible = False
+            DetailIconC.Visible = False
+            DetailIcon.Visible = False
             Dim tooltip As ToolTip
-            If AppHost.Current.GetMainForm().HasAdminRights = True Then
+            If MainForm.HasAdminRights = True Then
                 ' With OwnerDrawFixed the list raises DrawItem for each item, and items are
                 ' painted only if a handler draws them.
-                GetLogList().DrawMode = DrawMode.OwnerDrawFixed
-                tooltip = GetHintToolTip()
+                LogList.DrawMode = DrawMode.OwnerDrawFixed
+                tooltip = HintToolTip
                 tooltip.IsBalloon = True
                 tooltip.ToolTipIcon = ToolTipIcon.None
                 tooltip.BackColor = Color.White
@@ -77,92 +77,92 @@ Partial Public NotInheritable Class MainForm2
                 tooltip.InitialDelay = 300
                 tooltip.ReshowDelay = 200
                 tooltip.ShowAlways = True
-                ' With OwnerDraw set, the tip is painted by DrawRoundedToolTip, which is attached
+                ' With OwnerDraw set, the tip is painted by SystemInfoForm2.Toolbubble, which is attached
                 ' on the next line.
                 tooltip.OwnerDraw = True
-                AddHandler GetHintToolTip().Draw, New DrawToolTipEventHandler(AddressOf DrawRoundedToolTip)
+                AddHandler HintToolTip.Draw, New DrawToolTipEventHandler(AddressOf SystemInfoForm2.Toolbubble)
 
                 ' Each block sets one button's tooltip. A language outside -1 to 6 leaves that
                 ' button without tooltip text.
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616365982))
-                    Case 0 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616365999))
-                    Case 1 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616365598))
-                    Case 2 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616365606))
-                    Case 3 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616365801))
-                    Case 4 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616364382))
-                    Case 5 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616364403))
-                    Case 6 : GetHintToolTip().SetToolTip(GetCancelButton(), StringResources.GetString(616364334))
+                    Case -1 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365982))
+                    Case 0 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365999))
+                    Case 1 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365598))
+                    Case 2 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365606))
+                    Case 3 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365801))
+                    Case 4 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616364382))
+                    Case 5 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616364403))
+                    Case 6 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616364334))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364435))
-                    Case 0 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364457))
-                    Case 1 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364155))
-                    Case 2 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364035))
-                    Case 3 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364241))
-                    Case 4 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364210))
-                    Case 5 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364871))
-                    Case 6 : GetHintToolTip().SetToolTip(GetStartButton(), StringResources.GetString(616364848))
+                    Case -1 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364435))
+                    Case 0 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364457))
+                    Case 1 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364155))
+                    Case 2 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364035))
+                    Case 3 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364241))
+                    Case 4 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364210))
+                    Case 5 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364871))
+                    Case 6 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364848))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616365047))
-                    Case 0 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616364941))
-                    Case 1 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616364634))
-                    Case 2 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616364655))
-                    Case 3 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616364545))
-                    Case 4 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616364782))
-                    Case 5 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616364681))
-                    Case 6 : GetHintToolTip().SetToolTip(GetHelpButton(), StringResources.GetString(616363328))
+                    Case -1 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616365047))
+                    Case 0 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364941))
+                    Case 1 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364634))
+                    Case 2 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364655))
+                    Case 3 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364545))
+                    Case 4 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364782))
+                    Case 5 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364681))
+                    Case 6 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616363328))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363267))
-                    Case 0 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363484))
-                    Case 1 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363501))
-                    Case 2 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363445))
-                    Case 3 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363076))
-                    Case 4 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363229))
-                    Case 5 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363254))
-                    Case 6 : GetHintToolTip().SetToolTip(GetInfoButton(), StringResources.GetString(616363869))
+                    Case -1 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363267))
+                    Case 0 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363484))
+                    Case 1 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363501))
+                    Case 2 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363445))
+                    Case 3 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363076))
+                    Case 4 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363229))
+                    Case 5 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363254))
+                    Case 6 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363869))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616363796))
-                    Case 0 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616363810))
-                    Case 1 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616364011))
-                    Case 2 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616363944))
-                    Case 3 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616363642))
-                    Case 4 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616363723))
-                    Case 5 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616363754))
-                    Case 6 : GetHintToolTip().SetToolTip(GetOkButton(), StringResources.GetString(616362331))
+                    Case -1 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363796))
+                    Case 0 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363810))
+                    Case 1 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616364011))
+                    Case 2 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363944))
+                    Case 3 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363642))
+                    Case 4 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363723))
+                    Case 5 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363754))
+                    Case 6 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616362331))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362248))
-                    Case 0 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362278))
-                    Case 1 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362480))
-                    Case 2 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362379))
-                    Case 3 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362407))
-                    Case 4 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362004))
-                    Case 5 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362045))
-                    Case 6 : GetHintToolTip().SetToolTip(GetApplyButton(), StringResources.GetString(616362228))
+                    Case -1 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362248))
+                    Case 0 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362278))
+                    Case 1 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362480))
+                    Case 2 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362379))
+                    Case 3 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362407))
+                    Case 4 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362004))
+                    Case 5 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362045))
+                    Case 6 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362228))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362169))
-                    Case 0 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362831))
-                    Case 1 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362766))
-                    Case 2 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362957))
-                    Case 3 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362895))
-                    Case 4 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362520))
-                    Case 5 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362555))
-                    Case 6 : GetHintToolTip().SetToolTip(GetRefreshButton(), StringResources.GetString(616362750))
+                    Case -1 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362169))
+                    Case 0 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362831))
+                    Case 1 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362766))
+                    Case 2 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362957))
+                    Case 3 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362895))
+                    Case 4 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362520))
+                    Case 5 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362555))
+                    Case 6 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362750))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616362659))
-                    Case 0 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616361339))
-                    Case 1 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616361238))
-                    Case 2 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616361262))
-                    Case 3 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616361466))
-                    Case 4 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616361393))
-                    Case 5 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616361052))
-                    Case 6 : GetHintToolTip().SetToolTip(GetResetButton(), StringResources.GetString(616360977))
+                    Case -1 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616362659))
+                    Case 0 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616361339))
+                    Case 1 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616361238))
+                    Case 2 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616361262))
+                    Case 3 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616361466))
+                    Case 4 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616361393))
+                    Case 5 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616361052))
+                    Case 6 : HintToolTip.SetToolTip(ResetButton, StringResources.GetString(616360977))
                 End Select
 
                 Dim TextMemBox = String.Empty
@@ -182,25 +182,31 @@ Partial Public NotInheritable Class MainForm2
                 End Select
 
                 AppendOutput(TextMemBox)
-
-                ' Both scores run on the UI thread inside Load, so the window is not shown until
-                ' the 50 MB write and read have finished.
-                Dim deviceScore As Integer = QueryDeviceScore()
-                Dim diskScore As Integer = MeasureDiskSpeed()
-
-                ' Integer division rounds down, so 30 and 75 give 52. With a device score of 30,
-                ' 50 or 90 and a disk score of 0 to 100, the result lies between 15 and 95.
-                Dim midMemScore As Integer = (deviceScore + diskScore) \ 2
-
-                RunCheckAsync()
-                ReportProgress(midMemScore)
-                CheckNetworkStatus()
-                ReadNetworkConfig()
-                UpdateDriveTotals()
-                ScanDrives()
-                RunScanAsync()
+                RunLoadAsync()
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs the page's checks, from Load and again from Refresh.
+    ''' </summary>
+    Private Sub RunLoadAsync()
+        ' Both scores run on the UI thread inside Load, so the window is not shown until
+        ' the 50 MB write and read have finished.
+        Dim deviceScore As Integer = QueryDeviceScore()
+        Dim diskScore As Integer = MeasureDiskSpeed()
+
+        ' Integer division rounds down, so 30 and 75 give 52. With a device score of 30,
+        ' 50 or 90 and a disk score of 0 to 100, the result lies between 15 and 95.
+        Dim midMemScore As Integer = (deviceScore + diskScore) \ 2
+
+        CheckWmiStatus()
+        ReportProgress(midMemScore)
+        CheckNetworkStatus()
+        ReadNetworkConfig()
+        UpdateDriveTotals()
+        ListDrives()
+        CheckFiles()
     End Sub
 
     ''' <summary>
@@ -208,47 +214,47 @@ Partial Public NotInheritable Class MainForm2
     ''' current language. Case Else repeats the -1 texts.
     ''' </summary>
     Private Sub ShowErrorState()
-        AppHost.Current.GetMainForm().GetNetworkStatusLabel().ForeColor = Color.Red
-        AppHost.Current.GetMainForm().GetToolsStatusLabel().ForeColor = Color.Red
-        AppHost.Current.GetMainForm().GetBiosStatusLabel().ForeColor = Color.Red
+        MainForm.StatusCaptionLabel.ForeColor = Color.Red
+        MainForm.StatusTextLabel.ForeColor = Color.Red
+        MainForm.StatusHintLabel.ForeColor = Color.Red
 
         Select Case LanguageManager._selectedLanguage
             Case -1
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375741)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616395545)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616375718)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375741)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375718)
             Case 0
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375409)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616375322)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616375311)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375409)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375322)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375311)
             Case 1
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375508)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616375536)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616375523)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375508)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375536)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375523)
             Case 2
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375475)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616376159)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616376133)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375475)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616376159)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616376133)
             Case 3
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616376083)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616376096)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616376271)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616376083)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616376096)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616376271)
             Case 4
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375888)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616375929)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616375912)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375888)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375929)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375912)
             Case 5
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375827)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616375852)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616376013)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375827)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375852)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616376013)
             Case 6
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375946)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616375981)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616374600)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375946)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616375981)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616374600)
             Case Else
-                AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616375741)
-                AppHost.Current.GetMainForm().GetToolsStatusLabel().Text = StringResources.GetString(616395545)
-                AppHost.Current.GetMainForm().GetBiosStatusLabel().Text = StringResources.GetString(616375718)
+                MainForm.StatusCaptionLabel.Text = StringResources.GetString(616375741)
+                MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
+                MainForm.StatusHintLabel.Text = StringResources.GetString(616375718)
         End Select
 
         ' Form.ActiveForm is Nothing when no form of this application is active, for example when
@@ -256,7 +262,7 @@ Partial Public NotInheritable Class MainForm2
         If Not Form.ActiveForm Is Nothing Then
             ' After Clear the panel holds only the options form. Clear removes the old controls
             ' without disposing them.
-            AppHost.Current.GetMainForm().GetContentPanel().Controls.Clear()
+            MainForm.Panel1.Controls.Clear()
             Dim f As New OptionsForm()
             f.Dock = DockStyle.Fill
             ' A Form can be added to a Controls collection only when TopLevel is False; otherwise
@@ -264,7 +270,7 @@ Partial Public NotInheritable Class MainForm2
             f.TopLevel = False
             f.TopMost = True
             f.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-            AppHost.Current.GetMainForm().GetContentPanel().Controls.Add(f)
+            MainForm.Panel1.Controls.Add(f)
             f.Show()
         End If
     End Sub
@@ -274,15 +280,15 @@ Partial Public NotInheritable Class MainForm2
     ''' replaced straight away.
     ''' </summary>
     Public Sub ResetStatus()
-        AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = String.Empty
-        AppHost.Current.GetMainForm().GetNetworkStatusLabel().ForeColor = Color.Aqua
-        AppHost.Current.GetMainForm().GetNetworkStatusLabel().Text = StringResources.GetString(616361767)
+        MainForm.StatusCaptionLabel.Text = String.Empty
+        MainForm.StatusCaptionLabel.ForeColor = Color.Aqua
+        MainForm.StatusCaptionLabel.Text = StringResources.GetString(616361767)
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
         ' Refresh repaints the emptied list before RunLoadAsync starts.
-        GetLogList().Items.Clear()
-        GetLogList().Refresh()
+        LogList.Items.Clear()
+        LogList.Refresh()
         RunLoadAsync()
     End Sub
 
@@ -305,15 +311,15 @@ Partial Public NotInheritable Class MainForm2
         End Try
     End Sub
 
-    Private Sub OnBenchmarkClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnBenchmarkClick(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click
         ' Clearing first keeps only this run's result, since QueryDeviceScore adds at most one
         ' line.
-        GetChoiceList().Items.Clear()
-        GetChoiceIconC().Visible = False
-        GetChoiceIconA().Visible = False
-        GetChoiceIconB().Visible = False
-        GetChoiceIconD().Visible = False
-        GetChoiceIconE().Visible = False
+        ChoiceList.Items.Clear()
+        ChoiceIconC.Visible = False
+        ChoiceIconA.Visible = False
+        ChoiceIconB.Visible = False
+        ChoiceIconD.Visible = False
+        ChoiceIconE.Visible = False
         ' DoEvents lets the cleared list and hidden icons repaint before the blocking measurement.
         ' It also dispatches any other queued input at this point.
         Application.DoEvents()
@@ -334,40 +340,40 @@ Partial Public NotInheritable Class MainForm2
             For Each queryObjectDiskDrive As ManagementObject In DiskDrive.Get
                 If CBool(queryObjectDiskDrive(StringResources.GetString(616361910))) Then
                     Select Case LanguageManager._selectedLanguage
-                        Case -1 : GetChoiceList().Items.Add(StringResources.GetString(616359997))
-                        Case 0 : GetChoiceList().Items.Add(StringResources.GetString(616360158))
-                        Case 1 : GetChoiceList().Items.Add(StringResources.GetString(616360191))
-                        Case 2 : GetChoiceList().Items.Add(StringResources.GetString(616360081))
-                        Case 3 : GetChoiceList().Items.Add(StringResources.GetString(616360117))
-                        Case 4 : GetChoiceList().Items.Add(StringResources.GetString(616360830))
-                        Case 5 : GetChoiceList().Items.Add(StringResources.GetString(616360729))
-                        Case 6 : GetChoiceList().Items.Add(StringResources.GetString(616360736))
+                        Case -1 : ChoiceList.Items.Add(StringResources.GetString(616359997))
+                        Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360158))
+                        Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360191))
+                        Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360081))
+                        Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360117))
+                        Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360830))
+                        Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360729))
+                        Case 6 : ChoiceList.Items.Add(StringResources.GetString(616360736))
                     End Select
                     Return 30
                 Else
                     Select Case LanguageManager._selectedLanguage
-                        Case -1 : GetChoiceList().Items.Add(StringResources.GetString(616361647))
-                        Case 0 : GetChoiceList().Items.Add(StringResources.GetString(616360270))
-                        Case 1 : GetChoiceList().Items.Add(StringResources.GetString(616360288))
-                        Case 2 : GetChoiceList().Items.Add(StringResources.GetString(616360197))
-                        Case 3 : GetChoiceList().Items.Add(StringResources.GetString(616360409))
-                        Case 4 : GetChoiceList().Items.Add(StringResources.GetString(616360420))
-                        Case 5 : GetChoiceList().Items.Add(StringResources.GetString(616360335))
-                        Case 6 : GetChoiceList().Items.Add(StringResources.GetString(616360054))
+                        Case -1 : ChoiceList.Items.Add(StringResources.GetString(616361647))
+                        Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360270))
+                        Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360288))
+                        Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360197))
+                        Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360409))
+                        Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360420))
+                        Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360335))
+                        Case 6 : ChoiceList.Items.Add(StringResources.GetString(616360054))
                     End Select
                     Return 90
                 End If
             Next
         Catch
             Select Case LanguageManager._selectedLanguage
-                Case -1 : GetChoiceList().Items.Add(StringResources.GetString(616360953))
-                Case 0 : GetChoiceList().Items.Add(StringResources.GetString(616360863))
-                Case 1 : GetChoiceList().Items.Add(StringResources.GetString(616360867))
-                Case 2 : GetChoiceList().Items.Add(StringResources.GetString(616360563))
-                Case 3 : GetChoiceList().Items.Add(StringResources.GetString(616360455))
-                Case 4 : GetChoiceList().Items.Add(StringResources.GetString(616360684))
-                Case 5 : GetChoiceList().Items.Add(StringResources.GetString(616360595))
-                Case 6 : GetChoiceList().Items.Add(StringResources.GetString(616359258))
+                Case -1 : ChoiceList.Items.Add(StringResources.GetString(616360953))
+                Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360863))
+                Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360867))
+                Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360563))
+                Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360455))
+                Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360684))
+                Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360595))
+                Case 6 : ChoiceList.Items.Add(StringResources.GetString(616359258))
             End Select
         End Try
         Return 50

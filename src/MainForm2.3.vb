@@ -129,22 +129,22 @@ Partial Public NotInheritable Class MainForm2
         ' This picks the icon from the same bands as the text, whatever the language. It only ever
         ' sets Visible to True, so an icon shown by an earlier call stays visible.
         If filterValue < 40 Then
-            GetChoiceIconA().Visible = True
+            ChoiceIconA.Visible = True
         ElseIf filterValue < 60 Then
-            GetChoiceIconB().Visible = True
+            ChoiceIconB.Visible = True
         ElseIf filterValue < 80 Then
-            GetChoiceIconD().Visible = True
+            ChoiceIconD.Visible = True
         Else
-            GetChoiceIconE().Visible = True
+            ChoiceIconE.Visible = True
         End If
 
         ' The label has no separator before the colour name. For example, filterValue 55 with
         ' language 1 adds "color date:yellow  55%" and shows IconB.
-        GetChoiceList().Items.Add(setDate & colorName & "  " & filterValue & "%")
+        ChoiceList.Items.Add(setDate & colorName & "  " & filterValue & "%")
 
     End Sub
 
-    Private Sub OnRefreshClicked(sender As Object, e As EventArgs)
+    Private Sub OnRefreshClicked(sender As Object, e As EventArgs) Handles RefreshButton.Click
         ListDrives()
     End Sub
 
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub UpdateDriveTotals()
 
-        GetLogList().Items.Clear() ' Clear any previous data
+        LogList.Items.Clear() ' Clear any previous data
 
         ' Variables to store total and free space summed across all drives
         Dim totalSpaceSum As Long = 0
@@ -211,20 +211,20 @@ Partial Public NotInheritable Class MainForm2
 
         ' Display the total available and used space across all drives in the label with a specific color
 
-        GetInfoLabelF().Text = $"{totalSpaceSumGB}GB "
+        InfoLabelF.Text = $"{totalSpaceSumGB}GB "
         ' These labels use size 24 here and size 18 in ListDrives, so their size depends on which
         ' method ran last.
-        GetInfoLabelF().Font = New Font("Tahoma", 24, FontStyle.Bold) ' Set font size to 24 and style to Bold
-        GetInfoLabelF().ForeColor = Color.DodgerBlue
+        InfoLabelF.Font = New Font("Tahoma", 24, FontStyle.Bold) ' Set font size to 24 and style to Bold
+        InfoLabelF.ForeColor = Color.DodgerBlue
 
-        GetInfoLabelE().Text = $"{totalFreeSpaceSumGB}GB "
-        GetInfoLabelE().Font = New Font("Tahoma", 24, FontStyle.Bold) ' Set font size to 24 and style to Bold
-        GetInfoLabelE().ForeColor = Color.ForestGreen
+        InfoLabelE.Text = $"{totalFreeSpaceSumGB}GB "
+        InfoLabelE.Font = New Font("Tahoma", 24, FontStyle.Bold) ' Set font size to 24 and style to Bold
+        InfoLabelE.ForeColor = Color.ForestGreen
 
 
-        GetInfoLabelD().Text = $"({overallFreeSpacePercentage}%)"
-        GetInfoLabelD().Font = New Font("Tahoma", 24, FontStyle.Bold) ' Set font size to 24 and style to Bold
-        GetInfoLabelD().ForeColor = Color.Gray
+        InfoLabelD.Text = $"({overallFreeSpacePercentage}%)"
+        InfoLabelD.Font = New Font("Tahoma", 24, FontStyle.Bold) ' Set font size to 24 and style to Bold
+        InfoLabelD.ForeColor = Color.Gray
 
     End Sub
 
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub ListDrives()
 
-        GetLogList().Items.Clear() ' Clear any previous data
+        LogList.Items.Clear() ' Clear any previous data
 
         ' Variables to store total and free space summed across all drives
         Dim totalSpaceSum As Long = 0
@@ -365,25 +365,25 @@ Partial Public NotInheritable Class MainForm2
 
         ' Display the total available and used space across all drives in the label with a specific color
 
-        GetInfoLabelF().Text = $"{totalSpaceSumGB}GB "
+        InfoLabelF.Text = $"{totalSpaceSumGB}GB "
         ' Size 18 here differs from the 24 used in UpdateDriveTotals, so running either method
         ' resizes the same labels.
-        GetInfoLabelF().Font = New Font("Tahoma", 18, FontStyle.Bold) ' Set font size to 18 and style to Bold
-        GetInfoLabelF().ForeColor = Color.DodgerBlue
+        InfoLabelF.Font = New Font("Tahoma", 18, FontStyle.Bold) ' Set font size to 18 and style to Bold
+        InfoLabelF.ForeColor = Color.DodgerBlue
 
-        GetInfoLabelE().Text = $"{totalFreeSpaceSumGB}GB "
-        GetInfoLabelE().Font = New Font("Tahoma", 18, FontStyle.Bold) ' Set font size to 18 and style to Bold
-        GetInfoLabelE().ForeColor = Color.ForestGreen
+        InfoLabelE.Text = $"{totalFreeSpaceSumGB}GB "
+        InfoLabelE.Font = New Font("Tahoma", 18, FontStyle.Bold) ' Set font size to 18 and style to Bold
+        InfoLabelE.ForeColor = Color.ForestGreen
 
 
-        GetInfoLabelD().Text = $"({overallFreeSpacePercentage}%)"
-        GetInfoLabelD().Font = New Font("Tahoma", 18, FontStyle.Bold) ' Set font size to 18 and style to Bold
-        GetInfoLabelD().ForeColor = Color.Gray
+        InfoLabelD.Text = $"({overallFreeSpacePercentage}%)"
+        InfoLabelD.Font = New Font("Tahoma", 18, FontStyle.Bold) ' Set font size to 18 and style to Bold
+        InfoLabelD.ForeColor = Color.Gray
     End Sub
 
 
 
-    Private Sub OnOpenWebsiteClicked(sender As Object, e As EventArgs)
+    Private Sub OnOpenWebsiteClicked(sender As Object, e As EventArgs) Handles HelpButton.Click
         Try
             ' UseShellExecute lets the shell open the URL with the default browser. A URL is not
             ' an executable path and cannot be started directly.
@@ -401,7 +401,7 @@ Partial Public NotInheritable Class MainForm2
 
         Try
             Dim proc As New Process()
-            proc.StartInfo.FileName = "01 cmd.exe"
+            proc.StartInfo.FileName = "cmd.exe"
             proc.StartInfo.Arguments = "/c netsh wlan show interfaces"
             ' Redirecting standard output requires UseShellExecute to be False. CreateNoWindow
             ' hides the console that would otherwise flash up.
@@ -444,41 +444,41 @@ Partial Public NotInheritable Class MainForm2
                 ' language value outside -1 to 6 adds no line at all.
                 Select Case LanguageManager._selectedLanguage
                     Case Is = 0
-                        GetItemList().Items.Add($"     --- تم العثور على شبكة واي فاي --- {ssid}     - النوع: {connectionType}     - معدل الاستقبال: {rate}")
+                        ItemList.Items.Add($"     --- تم العثور على شبكة واي فاي --- {ssid}     - النوع: {connectionType}     - معدل الاستقبال: {rate}")
                     Case Is = 1
-                        GetItemList().Items.Add($"     --- Wi-Fi NETWORK FOUND --- {ssid}      - TYPE: {connectionType}     - RATE: {rate}")
+                        ItemList.Items.Add($"     --- Wi-Fi NETWORK FOUND --- {ssid}      - TYPE: {connectionType}     - RATE: {rate}")
                     Case Is = 2
-                        GetItemList().Items.Add($"     --- RÉSEAU WI-FI DETECTE--- {ssid}       - TIPO: {connectionType}     - VELOCIDAD: {rate}")
+                        ItemList.Items.Add($"     --- RÉSEAU WI-FI DETECTE--- {ssid}       - TIPO: {connectionType}     - VELOCIDAD: {rate}")
                     Case Is = 3
-                        GetItemList().Items.Add($"     --- RÉSEAU WI-FI DETECTE --- {ssid}       - TYPE: {connectionType}     - VITESSE: {rate}")
+                        ItemList.Items.Add($"     --- RÉSEAU WI-FI DETECTE --- {ssid}       - TYPE: {connectionType}     - VITESSE: {rate}")
                     Case Is = 4
-                        GetItemList().Items.Add($"     --- WLAN-NETZWERK GEFUNDEN --- {ssid}     - TYPEN: {connectionType}      - GESCHWINDIGKEIT: {rate}")
+                        ItemList.Items.Add($"     --- WLAN-NETZWERK GEFUNDEN --- {ssid}     - TYPEN: {connectionType}      - GESCHWINDIGKEIT: {rate}")
                     Case Is = 5
-                        GetItemList().Items.Add($"      --- REDE WI-FI ENCONTRADA--- {ssid}     - TYPE: {connectionType}     - SPEED: {rate}")
+                        ItemList.Items.Add($"      --- REDE WI-FI ENCONTRADA--- {ssid}     - TYPE: {connectionType}     - SPEED: {rate}")
                     Case Is = 6
-                        GetItemList().Items.Add($"     --- A fost găsită o rețea Wi-Fi --- {ssid}     - TYPE: {connectionType}     - VIZIE: {rate}")
+                        ItemList.Items.Add($"     --- A fost găsită o rețea Wi-Fi --- {ssid}     - TYPE: {connectionType}     - VIZIE: {rate}")
                     Case Is = -1
-                        GetItemList().Items.Add($"     --- تم العثور على شبكة واي فاي --- {ssid}     - النوع: {connectionType}     - معدل الاستقبال: {rate}")
+                        ItemList.Items.Add($"     --- تم العثور على شبكة واي فاي --- {ssid}     - النوع: {connectionType}     - معدل الاستقبال: {rate}")
                 End Select
             Else
                 Select Case LanguageManager._selectedLanguage
                     Case Is = -1
-                        GetItemList().Items.Add("لم يتم العثور على شبكة واي فاي")
+                        ItemList.Items.Add("لم يتم العثور على شبكة واي فاي")
                     Case Is = 0
-                        GetItemList().Items.Add("لم يتم العثور على شبكة واي فاي")
+                        ItemList.Items.Add("لم يتم العثور على شبكة واي فاي")
 
                     Case Is = 1
-                        GetItemList().Items.Add("NO Wi-Fi NETWORK FOUND")
+                        ItemList.Items.Add("NO Wi-Fi NETWORK FOUND")
                     Case Is = 2
-                        GetItemList().Items.Add("NO SE ENCUENTRA RED WI-FI")
+                        ItemList.Items.Add("NO SE ENCUENTRA RED WI-FI")
                     Case Is = 3
-                        GetItemList().Items.Add("NO RÉSEAU WI-FI TROUVÉ")
+                        ItemList.Items.Add("NO RÉSEAU WI-FI TROUVÉ")
                     Case Is = 4
-                        GetItemList().Items.Add("KEIN WLAN-NETZWERK GEFUNDEN")
+                        ItemList.Items.Add("KEIN WLAN-NETZWERK GEFUNDEN")
                     Case Is = 5
-                        GetItemList().Items.Add("NÃO ENCONTRADA REDE WI-FI")
+                        ItemList.Items.Add("NÃO ENCONTRADA REDE WI-FI")
                     Case Is = 6
-                        GetItemList().Items.Add("NU sa găsit nicio rețea WI-FI")
+                        ItemList.Items.Add("NU sa găsit nicio rețea WI-FI")
 
 
                 End Select
@@ -489,22 +489,22 @@ Partial Public NotInheritable Class MainForm2
             ' results are discarded.
             Select Case LanguageManager._selectedLanguage
                 Case Is = -1
-                    GetItemList().Items.Add("فشل في الحصول على اسم الشبكة")
+                    ItemList.Items.Add("فشل في الحصول على اسم الشبكة")
                 Case Is = 0
-                    GetItemList().Items.Add("فشل في الحصول على اسم الشبكة")
+                    ItemList.Items.Add("فشل في الحصول على اسم الشبكة")
 
                 Case Is = 1
-                    GetItemList().Items.Add("Fa     Failed to get the network name")
+                    ItemList.Items.Add("Fa     Failed to get the network name")
                 Case Is = 2
-                    GetItemList().Items.Add("No se pudo obtener el nombre de la red")
+                    ItemList.Items.Add("No se pudo obtener el nombre de la red")
                 Case Is = 3
-                    GetItemList().Items.Add("Échec de l'obtention du nom du réseau")
+                    ItemList.Items.Add("Échec de l'obtention du nom du réseau")
                 Case Is = 4
-                    GetItemList().Items.Add("Netzwerkname konnte nicht abgerufen werden")
+                    ItemList.Items.Add("Netzwerkname konnte nicht abgerufen werden")
                 Case Is = 5
-                    GetItemList().Items.Add("Falha ao obter o nome da rede")
+                    ItemList.Items.Add("Falha ao obter o nome da rede")
                 Case Is = 6
-                    GetItemList().Items.Add("Nu s-a reușit obținerea numelui rețelei")
+                    ItemList.Items.Add("Nu s-a reușit obținerea numelui rețelei")
 
             End Select
 
@@ -529,10 +529,10 @@ Partial Public NotInheritable Class MainForm2
         ' FooterIconE is shown as the starting state. It is hidden once any qualifying adapter is
         ' examined or the ping finishes. If an exception occurs before either happens, it stays
         ' visible.
-        GetFooterIconE().Visible = True
+        FooterIconE.Visible = True
 
         Try
-            GetItemList().Items.Clear()
+            ItemList.Items.Clear()
             ' الحصول على قائمة بجميع واجهات الشبكة التي قيد الاستخدام حالياً
             Dim activeInterfaces = NetworkInterface.GetAllNetworkInterfaces().Where(Function(nic) nic.OperationalStatus = OperationalStatus.Up AndAlso
                          (nic.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 OrElse
@@ -547,22 +547,22 @@ Partial Public NotInheritable Class MainForm2
                     Select Case LanguageManager._selectedLanguage
 
                         Case Is = -1
-                            GetItemList().Items.Add("لديك شبكة واي فاي نشطة")
+                            ItemList.Items.Add("لديك شبكة واي فاي نشطة")
                         Case Is = 0
-                            GetItemList().Items.Add("لديك شبكة واي فاي نشطة")
+                            ItemList.Items.Add("لديك شبكة واي فاي نشطة")
                         Case Is = 1
-                            GetItemList().Items.Add(("You have an active Wi-Fi network"))
+                            ItemList.Items.Add(("You have an active Wi-Fi network"))
                         Case Is = 2
-                            GetItemList().Items.Add(("Tienes una red Wi-Fi activa"))
+                            ItemList.Items.Add(("Tienes una red Wi-Fi activa"))
                         Case Is = 3
-                            GetItemList().Items.Add(("Avez-vous un réseau wi-fi actif"))
+                            ItemList.Items.Add(("Avez-vous un réseau wi-fi actif"))
                         Case Is = 4
-                            GetItemList().Items.Add(("Keine aktive WLAN-Netzwerkverbindung"))
+                            ItemList.Items.Add(("Keine aktive WLAN-Netzwerkverbindung"))
                         Case Is = 5
 
-                            GetItemList().Items.Add(("Você não tem uma rede WI-FI ativa"))
+                            ItemList.Items.Add(("Você não tem uma rede WI-FI ativa"))
                         Case Is = 6
-                            GetItemList().Items.Add(("Nu aveti o retea activa WI-FI"))
+                            ItemList.Items.Add(("Nu aveti o retea activa WI-FI"))
 
                     End Select
                     _isBusy = True
@@ -572,22 +572,22 @@ Partial Public NotInheritable Class MainForm2
                     Select Case LanguageManager._selectedLanguage
 
                         Case Is = -1
-                            GetItemList().Items.Add("لديك LAN نشط")
+                            ItemList.Items.Add("لديك LAN نشط")
                         Case Is = 0
-                            GetItemList().Items.Add("لديك LAN نشط")
+                            ItemList.Items.Add("لديك LAN نشط")
                         Case Is = 1
-                            GetItemList().Items.Add(("You have an active LAN network"))
+                            ItemList.Items.Add(("You have an active LAN network"))
                         Case Is = 2
-                            GetItemList().Items.Add(("Tienes una red LAN activa"))
+                            ItemList.Items.Add(("Tienes una red LAN activa"))
                         Case Is = 3
-                            GetItemList().Items.Add(("Avez-vous un réseau LAN actif"))
+                            ItemList.Items.Add(("Avez-vous un réseau LAN actif"))
                         Case Is = 4
-                            GetItemList().Items.Add(("Sie haben ein aktives LAN-Netzwerk"))
+                            ItemList.Items.Add(("Sie haben ein aktives LAN-Netzwerk"))
                         Case Is = 5
 
-                            GetItemList().Items.Add(("Você tem uma rede LAN ativa"))
+                            ItemList.Items.Add(("Você tem uma rede LAN ativa"))
                         Case Is = 6
-                            GetItemList().Items.Add(("Aveți o rețea LAN activă"))
+                            ItemList.Items.Add(("Aveți o rețea LAN activă"))
 
                     End Select
 
@@ -600,12 +600,12 @@ Partial Public NotInheritable Class MainForm2
                 ' visible.
                 If nic.GetIPProperties().UnicastAddresses.FirstOrDefault(Function(ip) ip.Address.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork) IsNot Nothing Then
 
-                    GetFooterIconE().Visible = False
-                    GetStatusIconA().Visible = True
+                    FooterIconE.Visible = False
+                    StatusIconA.Visible = True
                 Else
 
-                    GetFooterIconE().Visible = False
-                    GetStatusIconC().Visible = True
+                    FooterIconE.Visible = False
+                    StatusIconC.Visible = True
                 End If
 
                 If nic.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 Then
@@ -614,21 +614,21 @@ Partial Public NotInheritable Class MainForm2
                         Case Is = -1
                             ' NetworkInterface.Description is the adapter's description text, not
                             ' the network's SSID.
-                            GetItemList().Items.Add("اسم شبكة الواي فاي" & nic.Description)
+                            ItemList.Items.Add("اسم شبكة الواي فاي" & nic.Description)
                         Case Is = 0
-                            GetItemList().Items.Add("اسم شبكة الواي فاي" & nic.Description)
+                            ItemList.Items.Add("اسم شبكة الواي فاي" & nic.Description)
                         Case Is = 1
-                            GetItemList().Items.Add("Wi-Fi name" & nic.Description)
+                            ItemList.Items.Add("Wi-Fi name" & nic.Description)
                         Case Is = 2
-                            GetItemList().Items.Add("Nombre de la red de Wi-Fi: " & nic.Description)
+                            ItemList.Items.Add("Nombre de la red de Wi-Fi: " & nic.Description)
                         Case Is = 3
-                            GetItemList().Items.Add("Nom du réseau wi-fi" & nic.Description)
+                            ItemList.Items.Add("Nom du réseau wi-fi" & nic.Description)
                         Case Is = 4
-                            GetItemList().Items.Add("WLAN-Netzwerkname" & nic.Description)
+                            ItemList.Items.Add("WLAN-Netzwerkname" & nic.Description)
                         Case Is = 5
-                            GetItemList().Items.Add("Nome da rede Wi-Fi" & nic.Description)
+                            ItemList.Items.Add("Nome da rede Wi-Fi" & nic.Description)
                         Case Is = 6
-                            GetItemList().Items.Add("Numele retelei WIFI" & nic.Description)
+                            ItemList.Items.Add("Numele retelei WIFI" & nic.Description)
 
                     End Select
 
@@ -641,7 +641,7 @@ Partial Public NotInheritable Class MainForm2
             Dim pinger As New Ping()
             ' The timeout is 1000 ms. Timeouts and unreachable replies go to the Else branch,
             ' while a PingException from Send goes to the Catch below.
-            Dim reply As PingReply = pinger.Send("8.8.8.8", 1000)
+            Dim reply As PingReply = pinger.Send(AppConfig.PingHost, 1000)
             If reply.Status = IPStatus.Success Then
 
 
@@ -649,26 +649,26 @@ Partial Public NotInheritable Class MainForm2
 
                 Select Case LanguageManager._selectedLanguage
                     Case Is = -1
-                        GetItemList().Items.Add("الاتصال بالإنترنت يعمل")
+                        ItemList.Items.Add("الاتصال بالإنترنت يعمل")
                     Case Is = 0
-                        GetItemList().Items.Add("الاتصال بالإنترنت يعمل")
+                        ItemList.Items.Add("الاتصال بالإنترنت يعمل")
                     Case Is = 1
-                        GetItemList().Items.Add("Ok internet connection")
+                        ItemList.Items.Add("Ok internet connection")
                     Case Is = 2
-                        GetItemList().Items.Add("La conexión a Internet está funcionando")
+                        ItemList.Items.Add("La conexión a Internet está funcionando")
                     Case Is = 3
-                        GetItemList().Items.Add("La connexion internet est ok")
+                        ItemList.Items.Add("La connexion internet est ok")
                     Case Is = 4
-                        GetItemList().Items.Add("Internetverbindung funktioniert")
+                        ItemList.Items.Add("Internetverbindung funktioniert")
                     Case Is = 5
-                        GetItemList().Items.Add("A conexão com a Internet funciona")
+                        ItemList.Items.Add("A conexão com a Internet funciona")
                     Case Is = 6
-                        GetItemList().Items.Add("Internetul este OK")
+                        ItemList.Items.Add("Internetul este OK")
 
                 End Select
 
-                GetFooterIconE().Visible = False
-                GetFooterIconA().Visible = True
+                FooterIconE.Visible = False
+                FooterIconA.Visible = True
 
             Else
                 ' الاتصال بالإنترنت غير متاح
@@ -676,27 +676,27 @@ Partial Public NotInheritable Class MainForm2
                 Select Case LanguageManager._selectedLanguage
 
                     Case Is = -1
-                        GetItemList().Items.Add("لا يوجد اتصال بالإنترنت")
+                        ItemList.Items.Add("لا يوجد اتصال بالإنترنت")
                     Case Is = 0
-                        GetItemList().Items.Add("لا يوجد اتصال بالإنترنت")
+                        ItemList.Items.Add("لا يوجد اتصال بالإنترنت")
                     Case Is = 1
-                        GetItemList().Items.Add("No internet connection available")
+                        ItemList.Items.Add("No internet connection available")
                     Case Is = 2
-                        GetItemList().Items.Add("No hay conexión a Internet")
+                        ItemList.Items.Add("No hay conexión a Internet")
                     Case Is = 3
-                        GetItemList().Items.Add("Aucune connexion internet disponible")
+                        ItemList.Items.Add("Aucune connexion internet disponible")
                     Case Is = 4
-                        GetItemList().Items.Add("Keine Internetverbindung verfügbar")
+                        ItemList.Items.Add("Keine Internetverbindung verfügbar")
                     Case Is = 5
-                        GetItemList().Items.Add("Não há conexão com a Internet")
+                        ItemList.Items.Add("Não há conexão com a Internet")
                     Case Is = 6
-                        GetItemList().Items.Add("Nu este nicio conexiune la internet")
+                        ItemList.Items.Add("Nu este nicio conexiune la internet")
 
 
                 End Select
 
-                GetFooterIconE().Visible = False
-                GetFooterIconC().Visible = True
+                FooterIconE.Visible = False
+                FooterIconC.Visible = True
             End If
         Catch ex As Exception
             ' التعامل مع الأخطاء إذا حدثت
@@ -725,16 +725,16 @@ Partial Public NotInheritable Class MainForm2
 
             ' StatusIconC is shown on any error, including one thrown by the ping after an adapter
             ' already showed StatusIconA.
-            GetStatusIconC().Visible = True
+            StatusIconC.Visible = True
 
 
         End Try
 
     End Sub
-    Private Sub OnClearClicked(sender As Object, e As EventArgs)
-        GetLogList().Items.Clear()
-        ' Refresh repaints the emptied list right away, before ScanDrives runs.
-        GetLogList().Refresh()
-        ScanDrives()
+    Private Sub OnClearClicked(sender As Object, e As EventArgs) Handles ExitButton.Click
+        LogList.Items.Clear()
+        ' Refresh repaints the emptied list right away, before ListDrives runs.
+        LogList.Refresh()
+        ListDrives()
     End Sub
 End Class

@@ -5,20 +5,20 @@ Partial Public Class MainForm2
 
     ''' <summary>
     ''' Scans the temp folders synchronously on the UI thread, reports the count and size, and asks
-    ''' before calling CheckSystemAsync. With zero files found, no prompt is shown.
+    ''' before calling DeleteFilesAsync. With zero files found, no prompt is shown.
     ''' </summary>
-    Private Async Sub btnFullCleanup_Click(sender As Object, e As EventArgs)
-        GetChoiceIconF().Visible = False
-        GetChoiceIconJ().Visible = False
-        GetChoiceIconI().Visible = False
-        GetChoiceIconH().Visible = False
-        GetChoiceIconG().Visible = False
+    Private Async Sub btnFullCleanup_Click(sender As Object, e As EventArgs) Handles CancelButton.Click
+        ChoiceIconF.Visible = False
+        ChoiceIconJ.Visible = False
+        ChoiceIconI.Visible = False
+        ChoiceIconH.Visible = False
+        ChoiceIconG.Visible = False
         ' Icon J is shown while scanning. Refresh and Update force it to paint now, because the
         ' scan below blocks the UI thread until the first Await.
-        GetChoiceIconJ().Visible = True
-        GetChoiceIconJ().Refresh()
-        GetChoiceIconJ().Update()
-        GetHeaderTitle().Visible = False
+        ChoiceIconJ.Visible = True
+        ChoiceIconJ.Refresh()
+        ChoiceIconJ.Update()
+        HeaderTitle.Visible = False
 
         Dim cleanupDirectories As String()
         cleanupDirectories = {
@@ -61,17 +61,17 @@ Partial Public Class MainForm2
         ' 1,000,000 bytes gives 0.95.
         Dim totalSizeMB As Double = Math.Round(totalSizeBytes / 1024.0 / 1024.0, 2)
 
-        GetChoiceIconJ().Visible = False
+        ChoiceIconJ.Visible = False
         ' Severity icon by file count: 0 shows G, 1-99 shows H, 100-499 shows I, and 500 or more
         ' shows F.
         If totalFilesCount = 0 Then
-            GetChoiceIconG().Visible = True
+            ChoiceIconG.Visible = True
         ElseIf totalFilesCount < 100 Then
-            GetChoiceIconH().Visible = True
+            ChoiceIconH.Visible = True
         ElseIf totalFilesCount < 500 Then
-            GetChoiceIconI().Visible = True
+            ChoiceIconI.Visible = True
         Else
-            GetChoiceIconF().Visible = True
+            ChoiceIconF.Visible = True
         End If
 
         ' Language indexes -1 to 6 each have their own format string, taking the count as argument
@@ -118,15 +118,15 @@ Partial Public Class MainForm2
                     userChoice = MessageBox.Show(StringResources.acl(616309632), StringResources.acl(616309367), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             End Select
 
-            ' The icons are reset only after CheckSystemAsync completes, leaving G as the final
+            ' The icons are reset only after DeleteFilesAsync completes, leaving G as the final
             ' state.
             If userChoice = System.Windows.Forms.DialogResult.Yes Then
-                Await CheckSystemAsync()
-                GetChoiceIconF().Visible = False
-                GetChoiceIconJ().Visible = False
-                GetChoiceIconI().Visible = False
-                GetChoiceIconH().Visible = False
-                GetChoiceIconG().Visible = True
+                Await DeleteFilesAsync()
+                ChoiceIconF.Visible = False
+                ChoiceIconJ.Visible = False
+                ChoiceIconI.Visible = False
+                ChoiceIconH.Visible = False
+                ChoiceIconG.Visible = True
             Else
                 Select Case LanguageManager._selectedLanguage
                     Case -1
@@ -154,10 +154,10 @@ Partial Public Class MainForm2
     ''' Runs the power utility in a child process and reports one value taken from its output. D is
     ''' shown as the in-progress icon.
     ''' </summary>
-    Private Async Sub btnDeepAnalysis_Click(sender As Object, e As EventArgs)
-        GetDetailIconF().Visible = False
-        GetDetailIconD().Visible = True
-        GetDetailIconB().Visible = False
+    Private Async Sub btnDeepAnalysis_Click(sender As Object, e As EventArgs) Handles UndoButton.Click
+        DetailIconF.Visible = False
+        DetailIconD.Visible = True
+        DetailIconB.Visible = False
 
         Try
             Dim sx As String
@@ -232,8 +232,8 @@ Partial Public Class MainForm2
                     Case 6
                         notfindtxt = StringResources.acl(616302962)
                 End Select
-                GetHeaderTitle().Text = notfindtxt
-                GetDetailIconF().Visible = True
+                HeaderTitle.Text = notfindtxt
+                DetailIconF.Visible = True
                 Return
             End If
 
@@ -278,9 +278,9 @@ Partial Public Class MainForm2
                 If colonPos >= 0 AndAlso colonPos < significantLine.Length - 1 Then
                     Dim desc As String = significantLine.Substring(colonPos + 1).Trim()
                     AppendOutput(desc + Environment.NewLine)
-                    GetDetailIconB().Visible = True
-                    GetDetailIconF().Visible = False
-                    GetDetailIconD().Visible = False
+                    DetailIconB.Visible = True
+                    DetailIconF.Visible = False
+                    DetailIconD.Visible = False
                 End If
             Else
                 ' Fewer than three usable lines means the output could not be read, so a localized
@@ -306,9 +306,9 @@ Partial Public Class MainForm2
                 End Select
 
                 AppendOutput(msx + Environment.NewLine)
-                GetDetailIconD().Visible = True
-                GetDetailIconF().Visible = False
-                GetDetailIconB().Visible = False
+                DetailIconD.Visible = True
+                DetailIconF.Visible = False
+                DetailIconB.Visible = False
             End If
 
             ' Written after either branch of the parse, but not after the missing-file return or
@@ -380,9 +380,9 @@ Partial Public Class MainForm2
                     errdetail = StringResources.acl(616300810) & ex.Message
             End Select
             AppendOutput(errdetail + Environment.NewLine)
-            GetDetailIconF().Visible = True
-            GetDetailIconD().Visible = False
-            GetDetailIconB().Visible = False
+            DetailIconF.Visible = True
+            DetailIconD.Visible = False
+            DetailIconB.Visible = False
         End Try
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public NotInheritable Class MainForm2
     Public _valueSeven As String
 
     'Variable para la conexión a DB
-    Public _connection As New OleDb.OleDbConnection
+    Public _connection As OleDb.OleDbConnection
 
     ''' <summary>
     ''' All paging and selection counters start at zero until records are loaded.
@@ -59,6 +59,23 @@ Partial Public NotInheritable Class MainForm2
         Finally
             MyBase.Dispose(disposing)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds one line to the log list.
+    ''' </summary>
+    Private Sub AppendOutput(ByVal text As String)
+        LogList.Items.Add(text)
+    End Sub
+
+    ''' <summary>
+    ''' Draws the log's lines: OnFormLoad makes LogList OwnerDrawFixed.
+    ''' </summary>
+    Private Sub LogList_DrawItem(sender As Object, e As DrawItemEventArgs) Handles LogList.DrawItem
+        If e.Index < 0 Then Return
+        e.DrawBackground()
+        TextRenderer.DrawText(e.Graphics, LogList.Items(e.Index).ToString(), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left)
+        e.DrawFocusRectangle()
     End Sub
 
 End Class

@@ -1286,7 +1286,7 @@ ThirdPart:
     ''' <summary>
     ''' Paints each tooltip as a white rounded rectangle with a light gray border and black text.
     ''' </summary>
-    Private Sub Toolbubble(sender As Object, e As DrawToolTipEventArgs)
+    Friend Shared Sub Toolbubble(sender As Object, e As DrawToolTipEventArgs)
         Dim g As Graphics = e.Graphics
         Dim rect As Rectangle = e.Bounds
         Dim radius As Integer = 6
