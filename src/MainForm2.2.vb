@@ -77,8 +77,8 @@ Partial Public NotInheritable Class MainForm2
                 tooltip.InitialDelay = 300
                 tooltip.ReshowDelay = 200
                 tooltip.ShowAlways = True
-                ' With OwnerDraw set, the tip is painted by SystemInfoForm2.Toolbubble, which is attached
-                ' on the next line.
+                ' With OwnerDraw set, the tip is painted by SystemInfoForm2's Toolbubble, which is
+                ' attached on the next line.
                 tooltip.OwnerDraw = True
                 AddHandler HintToolTip.Draw, New DrawToolTipEventHandler(AddressOf SystemInfoForm2.Toolbubble)
 
