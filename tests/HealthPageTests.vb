@@ -137,21 +137,6 @@ Public Class HealthPageTests
         End Try
     End Sub
 
-    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
-    Private Declare Function XSetInputFocus Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11" (ByVal display As IntPtr) As Integer
-
-    ''' <summary>
-    ''' Gives the window the X input focus, which makes it the active form where no window manager
-    ''' runs (Xvfb), as a user's click on it would.
-    ''' </summary>
-    Private Shared Sub FocusWindow(ByVal window As Form)
-        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        XSetInputFocus(display, window.Handle, 2, IntPtr.Zero)
-        XCloseDisplay(display)
-        Ui.WaitFor(Function() Form.ActiveForm Is window, 5)
-    End Sub
-
     <Fact>
     Public Sub WithoutAdminRightsShowsRedStatusAndTheOptionsPage()
         Ui.Run(Sub()

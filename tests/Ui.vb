@@ -69,6 +69,21 @@ Friend Module Ui
         Return home
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (ByVal display As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Gives the window the X input focus, which makes it the active form where no window manager
+    ''' runs (Xvfb), as a user's click on it would.
+    ''' </summary>
+    Friend Sub FocusWindow(ByVal window As Form)
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(display, window.Handle, 2, IntPtr.Zero)
+        XCloseDisplay(display)
+        WaitFor(Function() Form.ActiveForm Is window, 5)
+    End Sub
+
     ''' <summary>Names the state icons that are showing.</summary>
     Friend Function VisibleIcons(ByVal home As MainForm) As String
         Return String.Join(" ", {home.PictureBox_Green, home.PictureBox_Orange, home.PictureBox_Red, home.PictureBox_Checking, home.PictureBox_Offline}.Where(Function(icon) icon.Visible).Select(Function(icon) icon.Name))
