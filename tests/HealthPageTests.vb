@@ -137,16 +137,4 @@ Public Class HealthPageTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub WithoutAdminRightsShowsRedStatusAndTheOptionsPage()
-        Ui.Run(Sub()
-                   Dim home As MainForm = Ui.ShowMainForm()
-                   home.HasAdminRights = False
-                   Ui.FocusWindow(home)
-                   home.Button_OpenBatteryCalculator.PerformClick()
-                   Assert.IsType(Of OptionsForm)(home.Panel1.Controls.Cast(Of Control)().Single())
-                   Assert.All({home.StatusCaptionLabel, home.StatusTextLabel, home.StatusHintLabel}, Sub(label) Assert.Equal(Color.Red, label.ForeColor))
-               End Sub)
-    End Sub
-
 End Class

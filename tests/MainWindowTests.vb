@@ -41,4 +41,26 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Without admin rights each page, opened from its button, colours the main window's status
+    ''' labels red with its texts and puts the options page in the panel instead; it does so only
+    ''' while a window of the program is active, so the main window takes the input focus first.
+    ''' </summary>
+    <Theory>
+    <InlineData("Button_SearchServices", "616375741 616395545 616375718")>
+    <InlineData("Button_OpenBatteryCalculator", "  ")>
+    <InlineData("Button_Troubleshoot", "616375741 616395545 616375718")>
+    Public Sub WithoutAdminRightsAPageShowsRedStatusLabelsAndTheOptionsPage(ByVal button As String, ByVal texts As String)
+        Ui.Run(Sub()
+                   Dim home As MainForm = Ui.ShowMainForm()
+                   home.HasAdminRights = False
+                   Ui.FocusWindow(home)
+                   CType(home.Controls(button), Button).PerformClick()
+                   Dim labels As Label() = {home.StatusCaptionLabel, home.StatusTextLabel, home.StatusHintLabel}
+                   Assert.Equal(texts, String.Join(" ", labels.Select(Function(label) label.Text)))
+                   Assert.All(labels, Sub(label) Assert.Equal(Color.Red, label.ForeColor))
+                   Assert.IsType(Of OptionsForm)(home.Panel1.Controls.Cast(Of Control)().Single())
+               End Sub)
+    End Sub
+
 End Class

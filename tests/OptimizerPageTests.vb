@@ -147,18 +147,4 @@ Public Class OptimizerPageTests
                End Sub)
     End Sub
 
-    ''' <summary>The page puts the options page in the panel only while a window of the program is active.</summary>
-    <Fact>
-    Public Sub WithoutAdminRightsTheStatusLabelsTurnRedAndOptionsShow()
-        Ui.Run(Sub()
-                   Dim home As MainForm = Ui.ShowMainForm()
-                   home.HasAdminRights = False
-                   Ui.FocusWindow(home)
-                   home.Button_Troubleshoot.PerformClick()
-                   Assert.Equal({"616375741", "616395545", "616375718"}, {home.StatusCaptionLabel.Text, home.StatusTextLabel.Text, home.StatusHintLabel.Text})
-                   Assert.True({home.StatusCaptionLabel, home.StatusTextLabel, home.StatusHintLabel}.All(Function(label) label.ForeColor = Color.Red))
-                   Assert.IsType(Of OptionsForm)(home.Panel1.Controls.Cast(Of Control)().Single())
-               End Sub)
-    End Sub
-
 End Class

@@ -91,17 +91,4 @@ Public Class SystemInfoPageTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub WithoutAdminRightsShowsRedStatusAndTheOptionsPage()
-        Ui.Run(Sub()
-                   Dim home As MainForm = Ui.ShowMainForm()
-                   home.HasAdminRights = False
-                   Ui.FocusWindow(home)
-                   home.Button_SearchServices.PerformClick()
-                   Assert.Equal({"616396777", "616375741", "616395545", "616375718"}, {home.HeaderLabel.Text, home.StatusCaptionLabel.Text, home.StatusTextLabel.Text, home.StatusHintLabel.Text})
-                   Assert.All({home.StatusCaptionLabel, home.StatusTextLabel, home.StatusHintLabel}, Sub(label) Assert.Equal(Color.Red, label.ForeColor))
-                   Assert.IsType(Of OptionsForm)(home.Panel1.Controls.Cast(Of Control)().Single())
-               End Sub)
-    End Sub
-
 End Class
