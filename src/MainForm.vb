@@ -349,11 +349,11 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' NoNetwork when no interface is up, NoGateway when no interface that is up has a gateway,
+    ''' NoNetwork when no interface but loopback is up, NoGateway when none of them has a gateway,
     ''' NoInternet when the ping address (AppConfig.PingHost) does not answer, else Connected.
     ''' </summary>
     Friend Function GetConnectionState() As CheckState
-        Dim upInterfaces As List(Of NetworkInterface) = NetworkInterface.GetAllNetworkInterfaces().Where(Function(adapter) adapter.OperationalStatus = OperationalStatus.Up).ToList()
+        Dim upInterfaces As List(Of NetworkInterface) = NetworkInterface.GetAllNetworkInterfaces().Where(Function(adapter) adapter.OperationalStatus = OperationalStatus.Up AndAlso adapter.NetworkInterfaceType <> NetworkInterfaceType.Loopback).ToList()
         If upInterfaces.Count = 0 Then
             Return CheckState.NoNetwork
         End If
