@@ -32,10 +32,10 @@ Partial Public Class MainForm2
         For Each directory As String In cleanupDirectories
             If IO.Directory.Exists(directory) Then
                 Try
-                    ' Any exception while listing a directory drops that whole directory, but the
-                    ' loop still scans the other one. Paths whose FileInfo cannot be built become
-                    ' Nothing and are filtered out.
-                    _fileList.AddRange(IO.Directory.GetFiles(directory, StringResources.acl(616309930), SearchOption.AllDirectories).Select(Function(f)
+                    ' A subfolder that cannot be listed adds no files, and the rest of the tree
+                    ' still does. Paths whose FileInfo cannot be built become Nothing and are
+                    ' filtered out.
+                    _fileList.AddRange(ListFilesBelow(directory, StringResources.acl(616309930)).Select(Function(f)
                                                                                                                                                   Try
                                                                                                                                                       Return New FileInfo(f)
                                                                                                                                                   Catch

@@ -258,10 +258,9 @@ Partial Public NotInheritable Class MainForm2
             ' A root that does not exist is skipped with no message.
             If Directory.Exists(folder) Then
                 Try
-                    ' GetFiles with AllDirectories collects the whole tree before returning. One
-                    ' unreadable subfolder makes it throw, so that root adds no files at all and
-                    ' the empty Catch below hides it.
-                    _fileList.AddRange(Directory.GetFiles(folder, StringResources.GetString(616309930), SearchOption.AllDirectories).Select(
+                    ' A subfolder that cannot be listed adds no files, and the rest of the root
+                    ' still does.
+                    _fileList.AddRange(ListFilesBelow(folder, StringResources.GetString(616309930)).Select(
                         Function(filePath As String) As FileInfo
                             Dim info As FileInfo
                             Try
@@ -312,5 +311,22 @@ Partial Public NotInheritable Class MainForm2
                 AppendOutput(String.Format(StringResources.GetString(616309102), fileCount, sizeMb) & Environment.NewLine)
         End Select
     End Sub
+
+    ''' <summary>
+    ''' Lists the files under folder that match pattern one folder at a time, so that a subfolder
+    ''' that cannot be listed, being unreadable or locked, adds no files and the rest of the tree
+    ''' still does.
+    ''' </summary>
+    Private Shared Function ListFilesBelow(ByVal folder As String, ByVal pattern As String) As List(Of String)
+        Dim files As New List(Of String)()
+        Try
+            files.AddRange(Directory.GetFiles(folder, pattern))
+            For Each subfolder As String In Directory.GetDirectories(folder)
+                files.AddRange(ListFilesBelow(subfolder, pattern))
+            Next
+        Catch ex As Exception
+        End Try
+        Return files
+    End Function
 
 End Class

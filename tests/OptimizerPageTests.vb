@@ -8,6 +8,9 @@ Public Class OptimizerPageTests
 
     Private Shared ReadOnly NL As String = Environment.NewLine
 
+    Private Declare Function chmod Lib "libc" (ByVal path As String, ByVal mode As Integer) As Integer
+    Private Declare Function setfsuid Lib "libc" (ByVal fsuid As Integer) As Integer
+
     Private Shared Function OpenOptimizer() As MainForm2
         Dim home As MainForm = Ui.ShowMainForm()
         home.Button_Troubleshoot.PerformClick()
@@ -83,7 +86,8 @@ Public Class OptimizerPageTests
     ''' <summary>
     ''' The scan pattern is a hidden text, so it matches files named by its id, in the temp folder
     ''' and below it. On Yes they are deleted and the log beside the program tells of each; on No
-    ''' they stay.
+    ''' they stay. On No the scan runs with the file rights of user nobody, who cannot read the
+    ''' locked folder beside them (as root, this thread's file user id is switched).
     ''' </summary>
     <Theory>
     <InlineData(DialogResult.Yes)>
@@ -91,6 +95,7 @@ Public Class OptimizerPageTests
     Public Sub FullCleanupDeletesTheScannedTempFilesOnYesOnly(ByVal answer As DialogResult)
         Dim files As String() = {Path.Combine(Path.GetTempPath(), "616309930"), Path.Combine(Path.GetTempPath(), "cache", "616309930")}
         Directory.CreateDirectory(Path.GetDirectoryName(files(1)))
+        chmod(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "locked")).FullName, 0)
         For Each name As String In files
             File.WriteAllText(name, "temp")
         Next
@@ -99,7 +104,12 @@ Public Class OptimizerPageTests
         Ui.Run(Sub()
                    Dim page As MainForm2 = OpenOptimizer()
                    page.LogList.Items.Clear()
-                   Assert.Equal({"616309171"}, Ui.AnswerMessageBoxes(answer, Sub() page.CancelButton.PerformClick()))
+                   If answer = DialogResult.No Then setfsuid(65534)
+                   Try
+                       Assert.Equal({"616309171"}, Ui.AnswerMessageBoxes(answer, Sub() page.CancelButton.PerformClick()))
+                   Finally
+                       setfsuid(0)
+                   End Try
                    If answer = DialogResult.Yes Then
                        Ui.WaitFor(Function() page.HeaderTitle.Text = "616305541")
                        Assert.Equal({"616309924" & NL}.Concat(files.Select(Function(name) "616307869" & Path.GetFullPath(name) & NL)).Concat({"616306681", "616306657", "616306570", "616306611"}.Select(Function(id) id & NL)), Lines(page.LogList))
