@@ -298,14 +298,15 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub CheckWmiStatus()
         Try
-            Dim searcher As New ManagementObjectSearcher(StringResources.GetString(616361921), StringResources.GetString(616361968))
-            For Each queryObject As ManagementObject In searcher.Get
-                If CBool(queryObject(StringResources.GetString(616361910))) Then
-                    AppendOutput(StringResources.GetString(616361563))
-                Else
-                    AppendOutput(StringResources.GetString(616361534))
-                End If
-            Next
+            Using searcher As New ManagementObjectSearcher(StringResources.GetString(616361921), StringResources.GetString(616361968)), queryResults As ManagementObjectCollection = searcher.Get
+                For Each queryObject As ManagementObject In queryResults
+                    If CBool(queryObject(StringResources.GetString(616361910))) Then
+                        AppendOutput(StringResources.GetString(616361563))
+                    Else
+                        AppendOutput(StringResources.GetString(616361534))
+                    End If
+                Next
+            End Using
         Catch
             AppendOutput(StringResources.GetString(616361508))
         End Try
@@ -336,34 +337,35 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Function QueryDeviceScore() As Integer
         Try
-            Dim DiskDrive As New ManagementObjectSearcher(StringResources.GetString(616361719), StringResources.GetString(616361702))
-            For Each queryObjectDiskDrive As ManagementObject In DiskDrive.Get
-                If CBool(queryObjectDiskDrive(StringResources.GetString(616361910))) Then
-                    Select Case LanguageManager._selectedLanguage
-                        Case -1 : ChoiceList.Items.Add(StringResources.GetString(616359997))
-                        Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360158))
-                        Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360191))
-                        Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360081))
-                        Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360117))
-                        Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360830))
-                        Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360729))
-                        Case 6 : ChoiceList.Items.Add(StringResources.GetString(616360736))
-                    End Select
-                    Return 30
-                Else
-                    Select Case LanguageManager._selectedLanguage
-                        Case -1 : ChoiceList.Items.Add(StringResources.GetString(616361647))
-                        Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360270))
-                        Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360288))
-                        Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360197))
-                        Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360409))
-                        Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360420))
-                        Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360335))
-                        Case 6 : ChoiceList.Items.Add(StringResources.GetString(616360054))
-                    End Select
-                    Return 90
-                End If
-            Next
+            Using DiskDrive As New ManagementObjectSearcher(StringResources.GetString(616361719), StringResources.GetString(616361702)), diskDrives As ManagementObjectCollection = DiskDrive.Get
+                For Each queryObjectDiskDrive As ManagementObject In diskDrives
+                    If CBool(queryObjectDiskDrive(StringResources.GetString(616361910))) Then
+                        Select Case LanguageManager._selectedLanguage
+                            Case -1 : ChoiceList.Items.Add(StringResources.GetString(616359997))
+                            Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360158))
+                            Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360191))
+                            Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360081))
+                            Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360117))
+                            Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360830))
+                            Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360729))
+                            Case 6 : ChoiceList.Items.Add(StringResources.GetString(616360736))
+                        End Select
+                        Return 30
+                    Else
+                        Select Case LanguageManager._selectedLanguage
+                            Case -1 : ChoiceList.Items.Add(StringResources.GetString(616361647))
+                            Case 0 : ChoiceList.Items.Add(StringResources.GetString(616360270))
+                            Case 1 : ChoiceList.Items.Add(StringResources.GetString(616360288))
+                            Case 2 : ChoiceList.Items.Add(StringResources.GetString(616360197))
+                            Case 3 : ChoiceList.Items.Add(StringResources.GetString(616360409))
+                            Case 4 : ChoiceList.Items.Add(StringResources.GetString(616360420))
+                            Case 5 : ChoiceList.Items.Add(StringResources.GetString(616360335))
+                            Case 6 : ChoiceList.Items.Add(StringResources.GetString(616360054))
+                        End Select
+                        Return 90
+                    End If
+                Next
+            End Using
         Catch
             Select Case LanguageManager._selectedLanguage
                 Case -1 : ChoiceList.Items.Add(StringResources.GetString(616360953))
@@ -380,10 +382,11 @@ Partial Public NotInheritable Class MainForm2
     End Function
 
     Private Function MeasureDiskSpeed() As Integer
+        Dim tempFile As String = Nothing
         Try
             ' GetTempFileName creates an empty file with a unique name, and FileMode.Create below
             ' overwrites it.
-            Dim tempFile As String = Path.GetTempFileName()
+            tempFile = Path.GetTempFileName()
             Dim testData(1024 * 1024 - 1) As Byte ' 1 MB
             Dim sw As New Stopwatch()
 
@@ -429,7 +432,12 @@ Partial Public NotInheritable Class MainForm2
             Return score
         Catch
             ' Any exception, from creating the temp file to deleting it, gives the neutral 50, the
-            ' same fallback value QueryDeviceScore uses.
+            ' same fallback value QueryDeviceScore uses. A test file already made is deleted first,
+            ' where it can be.
+            Try
+                If tempFile IsNot Nothing Then File.Delete(tempFile)
+            Catch
+            End Try
             Return 50
         End Try
     End Function

@@ -400,20 +400,22 @@ Partial Public NotInheritable Class MainForm2
     Private Sub ReadNetworkConfig()
 
         Try
-            Dim proc As New Process()
-            proc.StartInfo.FileName = "cmd.exe"
-            proc.StartInfo.Arguments = "/c netsh wlan show interfaces"
-            ' Redirecting standard output requires UseShellExecute to be False. CreateNoWindow
-            ' hides the console that would otherwise flash up.
-            proc.StartInfo.UseShellExecute = False
-            proc.StartInfo.RedirectStandardOutput = True
-            proc.StartInfo.CreateNoWindow = True
-            proc.Start()
+            Dim output As String
+            Using proc As New Process()
+                proc.StartInfo.FileName = "cmd.exe"
+                proc.StartInfo.Arguments = "/c netsh wlan show interfaces"
+                ' Redirecting standard output requires UseShellExecute to be False. CreateNoWindow
+                ' hides the console that would otherwise flash up.
+                proc.StartInfo.UseShellExecute = False
+                proc.StartInfo.RedirectStandardOutput = True
+                proc.StartInfo.CreateNoWindow = True
+                proc.Start()
 
-            ' The output is read to the end before WaitForExit. Waiting first could block if the
-            ' child fills the pipe buffer while nothing is reading it.
-            Dim output As String = proc.StandardOutput.ReadToEnd()
-            proc.WaitForExit()
+                ' The output is read to the end before WaitForExit. Waiting first could block if the
+                ' child fills the pipe buffer while nothing is reading it.
+                output = proc.StandardOutput.ReadToEnd()
+                proc.WaitForExit()
+            End Using
 
             Dim ssid As String = String.Empty
             Dim connectionType As String = String.Empty
@@ -638,10 +640,12 @@ Partial Public NotInheritable Class MainForm2
 
 
             ' فحص الاتصال بالإنترنت
-            Dim pinger As New Ping()
-            ' The timeout is 1000 ms. Timeouts and unreachable replies go to the Else branch,
-            ' while a PingException from Send goes to the Catch below.
-            Dim reply As PingReply = pinger.Send(AppConfig.PingHost, 1000)
+            Dim reply As PingReply
+            Using pinger As New Ping()
+                ' The timeout is 1000 ms. Timeouts and unreachable replies go to the Else branch,
+                ' while a PingException from Send goes to the Catch below.
+                reply = pinger.Send(AppConfig.PingHost, 1000)
+            End Using
             If reply.Status = IPStatus.Success Then
 
 

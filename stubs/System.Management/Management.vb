@@ -14,6 +14,7 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectSearcher
+        Inherits ComponentModel.Component
 
         Private ReadOnly scope As String
         Private ReadOnly query As String
@@ -47,9 +48,14 @@ Namespace System.Management
 
     Public Class ManagementObjectCollection
         Inherits ObjectModel.ReadOnlyCollection(Of ManagementObject)
+        Implements IDisposable
 
         Friend Sub New(ByVal items As IList(Of ManagementObject))
             MyBase.New(items)
+        End Sub
+
+        ''' <summary>The results hold no native handles here, so there is nothing to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
     End Class
