@@ -105,9 +105,9 @@ Partial Public NotInheritable Class MainForm2
                 ElseIf filterValue < 60 Then
                     colorName = "galben" ' Yellow
                 ElseIf filterValue < 80 Then
-                    colorName = "orice"
+                    colorName = "verde" ' Green
                 Else
-                    colorName = "verde"
+                    colorName = "albastru" ' Blue
                 End If
                 setDate = "Data coloranta:"
 
@@ -559,12 +559,12 @@ Partial Public NotInheritable Class MainForm2
                         Case Is = 3
                             ItemList.Items.Add(("Avez-vous un réseau wi-fi actif"))
                         Case Is = 4
-                            ItemList.Items.Add(("Keine aktive WLAN-Netzwerkverbindung"))
+                            ItemList.Items.Add(("Sie haben eine aktive WLAN-Netzwerkverbindung"))
                         Case Is = 5
 
-                            ItemList.Items.Add(("Você não tem uma rede WI-FI ativa"))
+                            ItemList.Items.Add(("Você tem uma rede WI-FI ativa"))
                         Case Is = 6
-                            ItemList.Items.Add(("Nu aveti o retea activa WI-FI"))
+                            ItemList.Items.Add(("Aveti o retea activa WI-FI"))
 
                     End Select
                     _isBusy = True
