@@ -266,11 +266,11 @@ Public NotInheritable Class SystemInfoForm2
             ' the log.
             UpdateBatteryDetails()
 
-            SearchPrinters()
+            FillDriveList()
 
-            TroubPrinters()
+            FillPrinterList()
 
-            TroubReestr()
+            FillAutorunList()
 
             MainBatteryLevel(SystemStatusLabel)
         Else
@@ -674,13 +674,13 @@ Public NotInheritable Class SystemInfoForm2
     ''' Refreshes the drive list.
     ''' </summary>
     Private Sub StorageButton_Click(sender As Object, e As EventArgs) Handles StorageButton.Click
-        SearchPrinters()
+        FillDriveList()
     End Sub
 
     ''' <summary>
     ''' Fills DriveList with one line per ready drive: its name, volume label and DriveType.
     ''' </summary>
-    Private Sub SearchPrinters()
+    Private Sub FillDriveList()
         Try
             DriveList.Items.Clear()
             ' Entries are collected in a separate list first. If the enumeration throws, the Catch
@@ -776,7 +776,7 @@ Public NotInheritable Class SystemInfoForm2
     ''' Lists one line per second-level subkey of a fixed HKEY_LOCAL_MACHINE key in AppList and logs
     ''' the key path it read.
     ''' </summary>
-    Private Sub TroubReestr()
+    Private Sub FillAutorunList()
         Try
             AppList.Items.Clear()
             ' The key is opened read-only under HKEY_LOCAL_MACHINE. OpenSubKey returns Nothing
@@ -884,13 +884,13 @@ Public NotInheritable Class SystemInfoForm2
     ''' Re-reads the printer list.
     ''' </summary>
     Private Sub PrinterRefreshButton_Click(sender As Object, e As EventArgs) Handles PrinterRefreshButton.Click
-        TroubPrinters()
+        FillPrinterList()
     End Sub
 
     ''' <summary>
     ''' Fills PrinterList with the names of the installed printers and logs that the search ran.
     ''' </summary>
-    Private Sub TroubPrinters()
+    Private Sub FillPrinterList()
         Try
             PrinterList.Items.Clear()
             ' InstalledPrinters yields the name of each printer installed for this session, in the
@@ -980,10 +980,10 @@ Public NotInheritable Class SystemInfoForm2
 
     Private Sub AppsRefreshButton_Click(sender As Object, e As EventArgs) Handles AppsRefreshButton.Click
         AppList.Items.Clear()
-        ' The emptied list is painted before the registry is read again. TroubReestr clears
+        ' The emptied list is painted before the registry is read again. FillAutorunList clears
         ' AppList itself as well, so it does not rely on this Clear.
         AppList.Refresh()
-        TroubReestr()
+        FillAutorunList()
     End Sub
 
     ''' <summary>
