@@ -55,7 +55,7 @@ Public NotInheritable Class SystemInfoForm2
             HoverTips.ShowAlways = True
             HoverTips.OwnerDraw = True
 
-            ' All status icons start hidden. MainBatteryLevel then shows at most one of
+            ' All status icons start hidden. ShowBatteryPresence then shows at most one of
             ' SystemMissingIcon and SystemPresentIcon.
             SystemMissingIcon.Visible = False
             SystemIconD.Visible = False
@@ -272,7 +272,7 @@ Public NotInheritable Class SystemInfoForm2
 
             FillAutorunList()
 
-            MainBatteryLevel(SystemStatusLabel)
+            ShowBatteryPresence(SystemStatusLabel)
         Else
             ' In this branch none of the lists is filled, and control passes to the options page.
             MainForm.StatusTextLabel.Text = ""
@@ -1064,12 +1064,12 @@ ThirdPart:
     ''' Sets the given label to a battery-presence text for the current language, shows the matching
     ''' icon and logs the result.
     ''' </summary>
-    Private Sub MainBatteryLevel(statusLabel As Label)
+    Private Sub ShowBatteryPresence(statusLabel As Label)
         Try
-            Dim Search As New ManagementObjectSearcher("Select * from Win32_Battery")
+            Dim batteryQuery As New ManagementObjectSearcher("Select * from Win32_Battery")
             ' Get() runs the WMI query. Zero Win32_Battery instances take the "not found" branch.
             ' Any other count takes the second branch, whatever the charge level.
-            If Search.Get().Count = 0 Then
+            If batteryQuery.Get().Count = 0 Then
                 Select Case LanguageManager._selectedLanguage
                     Case -1
                         statusLabel.Text = "Батарея не найдена"
