@@ -782,8 +782,8 @@ Public NotInheritable Class SystemInfoForm2
             ' The key is opened read-only under HKEY_LOCAL_MACHINE. OpenSubKey returns Nothing
             ' when the key does not exist; a permission failure throws instead and lands in the
             ' Catch at the end.
-            Dim _autoruns As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Fata Logic Systems\AutoCAD")
-            If _autoruns Is Nothing Then
+            Dim autorunKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Fata Logic Systems\AutoCAD")
+            If autorunKey Is Nothing Then
                 Select Case LanguageManager._selectedLanguage
                     Case -1
                         TextToBubble("")
@@ -808,25 +808,24 @@ Public NotInheritable Class SystemInfoForm2
             End If
             ' Only second-level subkeys produce items. A first-level subkey with no children of
             ' its own adds nothing to AppList.
-            For Each _regkey As String In _autoruns.GetSubKeyNames()
-                Dim _regSubKey As RegistryKey = _autoruns.OpenSubKey(_regkey)
-                If _regSubKey IsNot Nothing Then
-                    For Each _regKeyValue As String In _regSubKey.GetSubKeyNames()
-                        Dim _valueSubKey As RegistryKey = _regSubKey.OpenSubKey(_regKeyValue)
+            For Each groupName As String In autorunKey.GetSubKeyNames()
+                Dim groupKey As RegistryKey = autorunKey.OpenSubKey(groupName)
+                If groupKey IsNot Nothing Then
+                    For Each entryName As String In groupKey.GetSubKeyNames()
+                        Dim entryKey As RegistryKey = groupKey.OpenSubKey(entryName)
                         ' GetValue returns the given fallback text when the value is missing, so a
                         ' missing value still adds a line. CStr turns a numeric value into its
                         ' decimal text. A multi-string value is a String array, which CStr cannot
                         ' convert, and that throws into the Catch below.
-                        Dim regk As String = CStr(_valueSubKey.GetValue("MyPCtoolsBB", "Ошибка при получении информации"))
-                        AppList.Items.Add(regk)
+                        AppList.Items.Add(CStr(entryKey.GetValue("MyPCtoolsBB", "Ошибка при получении информации")))
                         ' Each nested key is closed inside the loop, so the number of open handles
                         ' does not grow with the number of subkeys.
-                        _valueSubKey.Close()
+                        entryKey.Close()
                     Next
-                    _regSubKey.Close()
+                    groupKey.Close()
                 End If
             Next
-            _autoruns.Close()
+            autorunKey.Close()
             ' The count can be zero here only when the key exists but has no second-level subkeys.
             If AppList.Items.Count = 0 Then
                 Select Case LanguageManager._selectedLanguage
