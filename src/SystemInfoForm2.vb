@@ -685,20 +685,20 @@ Public NotInheritable Class SystemInfoForm2
             DriveList.Items.Clear()
             ' Entries are collected in a separate list first. If the enumeration throws, the Catch
             ' clears DriveList, so a partial list is never left on screen.
-            Dim driveInfoList As New List(Of String)
+            Dim driveLines As New List(Of String)
             For Each drive As DriveInfo In My.Computer.FileSystem.Drives
                 ' IsReady is checked first because reading VolumeLabel on a drive that is not
                 ' ready, such as an empty optical drive, throws an IOException.
                 If drive.IsReady Then
-                    driveInfoList.Add($"Диск: {drive.Name}, Название: {drive.VolumeLabel}, Тип: {drive.DriveType}")
+                    driveLines.Add($"Диск: {drive.Name}, Название: {drive.VolumeLabel}, Тип: {drive.DriveType}")
                 End If
             Next
             ' With no ready drives, a single placeholder line is added. After this method
             ' DriveList.Items.Count is therefore never 0, and callers cannot use the count to
             ' detect "no drives".
-            If driveInfoList.Count > 0 Then
-                For Each driveInfo In driveInfoList
-                    DriveList.Items.Add(driveInfo)
+            If driveLines.Count > 0 Then
+                For Each driveLine In driveLines
+                    DriveList.Items.Add(driveLine)
                 Next
             Else
                 Select Case LanguageManager._selectedLanguage
