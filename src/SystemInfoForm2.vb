@@ -995,11 +995,11 @@ Public NotInheritable Class SystemInfoForm2
 
         Try
             chkArrayList.Add("Попытка запуска от имени администратора")
-            Dim regeditProcess = New ProcessStartInfo() With {
+            Dim cmdStartInfo = New ProcessStartInfo() With {
             .FileName = "cmd.exe",
             .UseShellExecute = True
             }
-            Process.Start(regeditProcess)
+            Process.Start(cmdStartInfo)
         Catch
             ' SecondPart is reached only through this GoTo, meaning only after the first start
             ' threw.
