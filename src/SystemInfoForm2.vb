@@ -986,15 +986,15 @@ Public NotInheritable Class SystemInfoForm2
     End Sub
 
     ''' <summary>
-    ''' Tries up to three process starts in turn. Each attempt appends its label to chkArrayList
+    ''' Tries up to three process starts in turn. Each attempt appends its label to attemptLabels
     ''' before it starts. If all three fail, the message lists every attempted label plus the last
     ''' exception's message.
     ''' </summary>
     Private Sub SystemInfoButton_Click(sender As Object, e As EventArgs) Handles SystemInfoButton.Click
-        Dim chkArrayList As New List(Of String)
+        Dim attemptLabels As New List(Of String)
 
         Try
-            chkArrayList.Add("Попытка запуска от имени администратора")
+            attemptLabels.Add("Попытка запуска от имени администратора")
             Dim cmdStartInfo = New ProcessStartInfo() With {
             .FileName = "cmd.exe",
             .UseShellExecute = True
@@ -1010,7 +1010,7 @@ Public NotInheritable Class SystemInfoForm2
 SecondPart:
 
         Try
-            chkArrayList.Add("Версия 2")
+            attemptLabels.Add("Версия 2")
             Dim processInfo As New ProcessStartInfo("regedit.exe", String.Empty) With {
             .UseShellExecute = True
         }
@@ -1022,7 +1022,7 @@ SecondPart:
         Exit Sub
 ThirdPart:
         Try
-            chkArrayList.Add("regedit.exe")
+            attemptLabels.Add("regedit.exe")
             ' Builds a full path under Environment.SystemDirectory rather than relying on the
             ' process search path.
             Dim pathToReg = System.IO.Path.Combine(System.Environment.SystemDirectory, "regedit.exe")
@@ -1034,28 +1034,28 @@ ThirdPart:
             }
             Process.Start(regeditProcessInfo)
         Catch ex As Exception
-            Dim exceptionLog As String = String.Empty
+            Dim errorMessage As String = String.Empty
             Select Case LanguageManager._selectedLanguage
                 Case -1
-                    exceptionLog = "Ошибка при открытии реестра " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "Ошибка при открытии реестра " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 0
-                    exceptionLog = "Ошибка при открытии реестра(English) " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "Ошибка при открытии реестра(English) " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 1
-                    exceptionLog = "Ошибка при открытии(Italiano) " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "Ошибка при открытии(Italiano) " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 2
-                    exceptionLog = "Ошибка (Deutchsch) " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "Ошибка (Deutchsch) " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 3
-                    exceptionLog = "Ошибка(France)  " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "Ошибка(France)  " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 4
-                    exceptionLog = "blbke lkjlkjk  " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "blbke lkjlkjk  " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 5
-                    exceptionLog = "уы пвуыьывут " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "уы пвуыьывут " & String.Join(", ", attemptLabels) & " " & ex.Message
                 Case 6
-                    exceptionLog = "Kакие то ошибки  " & String.Join(", ", chkArrayList) & " " & ex.Message
+                    errorMessage = "Kакие то ошибки  " & String.Join(", ", attemptLabels) & " " & ex.Message
             End Select
 
             ' The body text is localized, but the caption is the same for every language.
-            MessageBox.Show(exceptionLog, "Ошибка", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(errorMessage, "Ошибка", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
