@@ -1001,13 +1001,13 @@ Public NotInheritable Class SystemInfoForm2
             }
             Process.Start(cmdStartInfo)
         Catch
-            ' SecondPart is reached only through this GoTo, meaning only after the first start
+            ' TryRegedit is reached only through this GoTo, meaning only after the first start
             ' threw.
-            GoTo SecondPart
+            GoTo TryRegedit
         End Try
         ' If the first start succeeds, the handler ends here and the later attempts never run.
         Exit Sub
-SecondPart:
+TryRegedit:
 
         Try
             attemptLabels.Add("Версия 2")
@@ -1016,11 +1016,11 @@ SecondPart:
         }
             Process.Start(processInfo)
         Catch
-            ' ThirdPart is reached only after the second start also threw.
-            GoTo ThirdPart
+            ' TryElevatedRegedit is reached only after the second start also threw.
+            GoTo TryElevatedRegedit
         End Try
         Exit Sub
-ThirdPart:
+TryElevatedRegedit:
         Try
             attemptLabels.Add("regedit.exe")
             ' Builds a full path under Environment.SystemDirectory rather than relying on the
