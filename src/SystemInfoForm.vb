@@ -183,8 +183,8 @@ Public Class SystemInfoForm
         End Select
 
         'GetSystemInfo
-        Dim uptimeDays As Integer = CalculateVillageAge()
-        uptimeText = CalculateVillageRentFormatted()
+        Dim uptimeDays As Integer = GetUptimeDays()
+        uptimeText = GetUptimeText()
         CaptionLabelTwo.Text = String.Format(StringResources.GetString(616394354), uptimeText)
         UpdateSystemInfo()
         GetCPUName()
@@ -218,7 +218,7 @@ Public Class SystemInfoForm
 
 #Region "System INFO"
 
-    Private Function CalculateVillageAge() As Integer
+    Private Function GetUptimeDays() As Integer
         Dim uptimeDays As Integer = 0
         Try
             Dim operatingSystem As New ManagementObject(StringResources.GetString(616393115))
@@ -229,7 +229,7 @@ Public Class SystemInfoForm
         Return uptimeDays
     End Function
 
-    Private Function CalculateVillageRentFormatted() As String
+    Private Function GetUptimeText() As String
         Dim activityDetails As List(Of String)
         Try
             Dim operatingSystem As New ManagementObject(StringResources.GetString(616393115))
@@ -893,7 +893,7 @@ Public Class SystemInfoForm
             score += 1
         End If
 
-        If CalculateVillageAge() < 3 Then
+        If GetUptimeDays() < 3 Then
             score += 1
         End If
 
@@ -939,7 +939,7 @@ Public Class SystemInfoForm
             score += 1
         End If
 
-        If CalculateVillageAge() < 3 Then
+        If GetUptimeDays() < 3 Then
             score += 1
         End If
 
@@ -1289,7 +1289,7 @@ Public Class SystemInfoForm
             If Process.GetCurrentProcess().TotalProcessorTime.TotalMinutes > 10 Then
                 AddLogLine(StringResources.GetString(616378445))
             End If
-            If CalculateVillageAge() > 14 Then
+            If GetUptimeDays() > 14 Then
                 AddLogLine(StringResources.GetString(616378404))
             End If
         Catch
