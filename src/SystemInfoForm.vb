@@ -212,7 +212,7 @@ Public Class SystemInfoForm
                 AddLogLine(StringResources.GetString(616393182))
         End Select
 
-        VerifyHumanMemoryToday()
+        ShowHealthRating()
         SolveHumanMemory2()
     End Sub
 
@@ -875,7 +875,7 @@ Public Class SystemInfoForm
 
 #Region "Verify the HEALTH"
 
-    Private Sub VerifyHumanMemory()
+    Private Sub ShowHealthRatingUntranslated()
         Dim score As Integer = 0
 
         Dim memoryAvailableGB As Double = My.Computer.Info.AvailablePhysicalMemory / 1024 ^ 3
@@ -921,7 +921,7 @@ Public Class SystemInfoForm
         End If
     End Sub
 
-    Private Sub VerifyHumanMemoryToday()
+    Private Sub ShowHealthRating()
         Dim score As Integer = 0
 
         Dim memoryAvailableGB As Double = My.Computer.Info.AvailablePhysicalMemory / 1024 ^ 3
@@ -1219,7 +1219,7 @@ Public Class SystemInfoForm
             Case 6
                 AddLogLine(StringResources.GetString(616382076))
         End Select
-        VerifyHumanMemoryToday()
+        ShowHealthRating()
         SolveHumanMemory2()
     End Sub
 

@@ -43,7 +43,7 @@ Public Class SystemInfoPageTests
                    Assert.True(page.PingOkIcon.Visible)
                    Assert.Equal({"616394339"}, Log(page))
                    Assert.IsType(Of ArgumentException)(Assert.Single(failures))
-                   Assert.Contains("SystemInfoForm.VerifyHumanMemoryToday", failures(0).StackTrace)
+                   Assert.Contains("SystemInfoForm.ShowHealthRating", failures(0).StackTrace)
                End Sub)
     End Sub
 
