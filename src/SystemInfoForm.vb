@@ -900,17 +900,16 @@ Public Class SystemInfoForm
         If GetGraphicsCardInfo().ToUpper().Contains(StringResources.GetString(616391335)) Then
             score += 2
         End If
-        Dim user As Integer = score
 
-        If user >= 6 AndAlso user <= 7 Then
+        If score >= 6 AndAlso score <= 7 Then
             AddLogLine(StringResources.GetString(616384673))
             DiskStatusLabel.Text = StringResources.GetString(616384673)
             MemoryOkIcon.Visible = True
-        ElseIf user >= 4 AndAlso user <= 5 Then
+        ElseIf score >= 4 AndAlso score <= 5 Then
             AddLogLine(StringResources.GetString(616385356))
             DiskStatusLabel.Text = StringResources.GetString(616385356)
             CpuOkIcon.Visible = True
-        ElseIf user >= 2 AndAlso user <= 3 Then
+        ElseIf score >= 2 AndAlso score <= 3 Then
             AddLogLine(StringResources.GetString(616385394))
             DiskStatusLabel.Text = StringResources.GetString(616385394)
             StatusIconFive.Visible = True
@@ -952,19 +951,17 @@ Public Class SystemInfoForm
         StatusIconFive.Visible = False
         StatusIconSix.Visible = False
 
-        Dim user As Integer = score
-
         Select Case LanguageManager._selectedLanguage
             Case -1
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616384673))
                     DiskStatusLabel.Text = StringResources.GetString(616384673)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385356))
                     DiskStatusLabel.Text = StringResources.GetString(616385356)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385394))
                     DiskStatusLabel.Text = StringResources.GetString(616385394)
                     StatusIconFive.Visible = True
@@ -974,15 +971,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 0
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385281))
                     DiskStatusLabel.Text = StringResources.GetString(616385281)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385312))
                     DiskStatusLabel.Text = StringResources.GetString(616385312)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385482))
                     DiskStatusLabel.Text = StringResources.GetString(616385482)
                     StatusIconFive.Visible = True
@@ -992,15 +989,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 1
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385435))
                     DiskStatusLabel.Text = StringResources.GetString(616385435)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385413))
                     DiskStatusLabel.Text = StringResources.GetString(616385413)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385451))
                     DiskStatusLabel.Text = StringResources.GetString(616385451)
                     StatusIconFive.Visible = True
@@ -1010,15 +1007,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 2
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385144))
                     DiskStatusLabel.Text = StringResources.GetString(616385144)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385127))
                     DiskStatusLabel.Text = StringResources.GetString(616385127)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385024))
                     DiskStatusLabel.Text = StringResources.GetString(616385024)
                     StatusIconFive.Visible = True
@@ -1028,15 +1025,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 3
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385232))
                     DiskStatusLabel.Text = StringResources.GetString(616385232)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385263))
                     DiskStatusLabel.Text = StringResources.GetString(616385263)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385154))
                     DiskStatusLabel.Text = StringResources.GetString(616385154)
                     StatusIconFive.Visible = True
@@ -1046,15 +1043,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 4
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616383868))
                     DiskStatusLabel.Text = StringResources.GetString(616383868)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616383841))
                     DiskStatusLabel.Text = StringResources.GetString(616383841)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616383766))
                     DiskStatusLabel.Text = StringResources.GetString(616383766)
                     StatusIconFive.Visible = True
@@ -1064,15 +1061,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 5
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616383778))
                     DiskStatusLabel.Text = StringResources.GetString(616383778)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616383899))
                     DiskStatusLabel.Text = StringResources.GetString(616383899)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616383578))
                     DiskStatusLabel.Text = StringResources.GetString(616383578)
                     StatusIconFive.Visible = True
@@ -1082,15 +1079,15 @@ Public Class SystemInfoForm
                     StatusIconSix.Visible = True
                 End If
             Case 6
-                If user >= 6 AndAlso user <= 7 Then
+                If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616383706))
                     DiskStatusLabel.Text = StringResources.GetString(616383706)
                     MemoryOkIcon.Visible = True
-                ElseIf user >= 4 AndAlso user <= 5 Then
+                ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616383735))
                     DiskStatusLabel.Text = StringResources.GetString(616383735)
                     CpuOkIcon.Visible = True
-                ElseIf user >= 2 AndAlso user <= 3 Then
+                ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616383626))
                     DiskStatusLabel.Text = StringResources.GetString(616383626)
                     StatusIconFive.Visible = True
