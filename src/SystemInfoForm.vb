@@ -213,7 +213,7 @@ Public Class SystemInfoForm
         End Select
 
         ShowHealthRating()
-        SolveHumanMemory2()
+        ShowSecurityTips()
     End Sub
 
 #Region "System INFO"
@@ -1099,22 +1099,21 @@ Public Class SystemInfoForm
         End Select
     End Sub
 
-    Private Sub SolveHumanMemory1()
-        Dim test As New List(Of String) From {
+    Private Sub ShowSecurityTipsAfterLanguageZeroTips()
+        Dim securityTips As New List(Of String) From {
             StringResources.GetString(616384322),
             StringResources.GetString(616384284),
             StringResources.GetString(616384319),
             StringResources.GetString(616384295)
         }
-        PostSecurityTips(test)
+        PostSecurityTips(securityTips)
     End Sub
 
-    Private Sub SolveHumanMemory2()
-        Dim test As New List(Of String)()
-        PostSecurityTips(test)
+    Private Sub ShowSecurityTips()
+        PostSecurityTips(New List(Of String)())
     End Sub
 
-    Private Sub PostSecurityTips(test As List(Of String))
+    Private Sub PostSecurityTips(securityTips As List(Of String))
         Select Case LanguageManager._selectedLanguage
             Case -1
                 AddLogLine(StringResources.GetString(616384455))
@@ -1136,24 +1135,24 @@ Public Class SystemInfoForm
 
         Select Case LanguageManager._selectedLanguage
             Case -1
-                test.AddRange(New String() {StringResources.GetString(616382795), StringResources.GetString(616382838), StringResources.GetString(616382750), StringResources.GetString(616382723)})
+                securityTips.AddRange(New String() {StringResources.GetString(616382795), StringResources.GetString(616382838), StringResources.GetString(616382750), StringResources.GetString(616382723)})
             Case 0
-                test.AddRange(New String() {StringResources.GetString(616384322), StringResources.GetString(616384284), StringResources.GetString(616384319), StringResources.GetString(616384295)})
+                securityTips.AddRange(New String() {StringResources.GetString(616384322), StringResources.GetString(616384284), StringResources.GetString(616384319), StringResources.GetString(616384295)})
             Case 1
-                test.AddRange(New String() {StringResources.GetString(616382761), StringResources.GetString(616382916), StringResources.GetString(616382946), StringResources.GetString(616382858)})
+                securityTips.AddRange(New String() {StringResources.GetString(616382761), StringResources.GetString(616382916), StringResources.GetString(616382946), StringResources.GetString(616382858)})
             Case 2
-                test.AddRange(New String() {StringResources.GetString(616382899), StringResources.GetString(616382559), StringResources.GetString(616382586), StringResources.GetString(616382561)})
+                securityTips.AddRange(New String() {StringResources.GetString(616382899), StringResources.GetString(616382559), StringResources.GetString(616382586), StringResources.GetString(616382561)})
             Case 3
-                test.AddRange(New String() {StringResources.GetString(616382477), StringResources.GetString(616382678), StringResources.GetString(616382691), StringResources.GetString(616382650)})
+                securityTips.AddRange(New String() {StringResources.GetString(616382477), StringResources.GetString(616382678), StringResources.GetString(616382691), StringResources.GetString(616382650)})
             Case 4
-                test.AddRange(New String() {StringResources.GetString(616383315), StringResources.GetString(616383352), StringResources.GetString(616383337), StringResources.GetString(616383256)})
+                securityTips.AddRange(New String() {StringResources.GetString(616383315), StringResources.GetString(616383352), StringResources.GetString(616383337), StringResources.GetString(616383256)})
             Case 5
-                test.AddRange(New String() {StringResources.GetString(616383255), StringResources.GetString(616383276), StringResources.GetString(616383431), StringResources.GetString(616383376)})
+                securityTips.AddRange(New String() {StringResources.GetString(616383255), StringResources.GetString(616383276), StringResources.GetString(616383431), StringResources.GetString(616383376)})
             Case 6
-                test.AddRange(New String() {StringResources.GetString(616383409), StringResources.GetString(616383052), StringResources.GetString(616383085), StringResources.GetString(616382990)})
+                securityTips.AddRange(New String() {StringResources.GetString(616383409), StringResources.GetString(616383052), StringResources.GetString(616383085), StringResources.GetString(616382990)})
         End Select
 
-        For Each tip As String In test
+        For Each tip As String In securityTips
             Thread.Sleep(500)
 
             Select Case LanguageManager._selectedLanguage
@@ -1217,7 +1216,7 @@ Public Class SystemInfoForm
                 AddLogLine(StringResources.GetString(616382076))
         End Select
         ShowHealthRating()
-        SolveHumanMemory2()
+        ShowSecurityTips()
     End Sub
 
     Private Sub CheckProcesses()
