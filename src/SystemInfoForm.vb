@@ -18,7 +18,7 @@ Public Class SystemInfoForm
 
     End Sub
 
-    Private Sub InitialLoads(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub SystemInfoForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim nChoice As Integer = LanguageManager.LoadSavedLanguage()
         LanguageManager._selectedLanguage = nChoice
         LanguageManager.ApplyLanguage(Me, nChoice)
