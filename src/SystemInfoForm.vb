@@ -189,7 +189,7 @@ Public Class SystemInfoForm
         UpdateSystemInfo()
         GetCPUName()
         GetMemoryInfo()
-        GetNetworkSpeedInfo()
+        ShowNetworkStatus()
         RunSystemQuery()
         LogListBox.Items.Clear()
 
@@ -418,7 +418,7 @@ Public Class SystemInfoForm
         End Try
     End Sub
 
-    Private Sub GetNetworkSpeedInfo()
+    Private Sub ShowNetworkStatus()
         StatusIconTwo.Visible = True
         Try
             NetworkListBox.Items.Clear()
