@@ -106,7 +106,7 @@ Public Class SystemInfoForm
         If Not MainForm.HasAdminRights Then
             MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
             MainForm.StatusHintLabel.Text = StringResources.GetString(616395530)
-            ShowInternetWarning()
+            ShowNoAdminRightsWarning()
             Exit Sub
         End If
 
@@ -1386,7 +1386,7 @@ Public Class SystemInfoForm
         LogListBox.Refresh()
     End Sub
 
-    Private Sub ShowInternetWarning()
+    Private Sub ShowNoAdminRightsWarning()
         MainForm.StatusCaptionLabel.ForeColor = Color.Red
         MainForm.StatusTextLabel.ForeColor = Color.Red
         MainForm.StatusHintLabel.ForeColor = Color.Red
