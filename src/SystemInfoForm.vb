@@ -838,7 +838,7 @@ Public Class SystemInfoForm
         End Try
     End Sub
 
-    Private Sub ShowUptime()
+    Private Sub TimeTwoSecondWait()
         Dim startTime As DateTime = DateTime.Now
         Thread.Sleep(2000)
 
