@@ -393,24 +393,24 @@ Public Class SystemInfoForm
 
     Private Sub GetMemoryInfo()
         Try
-            Dim usoRAM As Double = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 ^ 3, 2)
+            Dim totalRamGB As Double = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 ^ 3, 2)
             Select Case LanguageManager._selectedLanguage
                 Case -1
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616390106), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616390106), totalRamGB)
                 Case 0
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616390085), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616390085), totalRamGB)
                 Case 1
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616390115), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616390115), totalRamGB)
                 Case 2
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616390031), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616390031), totalRamGB)
                 Case 3
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616390060), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616390060), totalRamGB)
                 Case 4
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616389751), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616389751), totalRamGB)
                 Case 5
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616389652), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616389652), totalRamGB)
                 Case 6
-                    MemoryLabel.Text = String.Format(StringResources.GetString(616389843), usoRAM)
+                    MemoryLabel.Text = String.Format(StringResources.GetString(616389843), totalRamGB)
             End Select
 
         Catch ex As Exception
