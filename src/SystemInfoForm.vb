@@ -857,18 +857,18 @@ Public Class SystemInfoForm
         Dim stopwatch As New Stopwatch()
         stopwatch.Start()
 
-        Dim resultadoMatematico As Double = 0
+        Dim sumOfRoots As Double = 0
         For i As Integer = 1 To 1000000
-            resultadoMatematico += Math.Sqrt(i)
+            sumOfRoots += Math.Sqrt(i)
         Next
 
         stopwatch.Stop()
 
-        Dim interpretacaoDesempenho As String =
+        Dim speedRating As String =
         If(stopwatch.ElapsedMilliseconds < 100, StringResources.GetString(616384668),
            If(stopwatch.ElapsedMilliseconds < 500, StringResources.GetString(616384736), StringResources.GetString(616384757)))
 
-        AddLogLine(String.Format(StringResources.GetString(616384649), interpretacaoDesempenho, stopwatch.ElapsedMilliseconds))
+        AddLogLine(String.Format(StringResources.GetString(616384649), speedRating, stopwatch.ElapsedMilliseconds))
     End Sub
 
 #End Region
