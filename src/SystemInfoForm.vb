@@ -19,9 +19,9 @@ Public Class SystemInfoForm
     End Sub
 
     Private Sub SystemInfoForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim nChoice As Integer = LanguageManager.LoadSavedLanguage()
-        LanguageManager._selectedLanguage = nChoice
-        LanguageManager.ApplyLanguage(Me, nChoice)
+        Dim language As Integer = LanguageManager.LoadSavedLanguage()
+        LanguageManager._selectedLanguage = language
+        LanguageManager.ApplyLanguage(Me, language)
 
         MainForm.HeaderLabel.ForeColor = Color.Aqua
         Dim uptimeText As String
