@@ -265,7 +265,7 @@ Public Class SystemInfoForm
             Dim nTotalGB As Integer = CInt(nDriveC.TotalSize / 1024 ^ 3)
             Dim freeGB As Integer = CInt(nDriveC.AvailableFreeSpace / 1024 ^ 3)
             Dim usedGB As Integer = nTotalGB - freeGB
-            Dim freePercent As Integer = CInt(CDbl(freeGB) / CDbl(nTotalGB) * 100)
+            Dim freePercent As Integer = CInt(freeGB / nTotalGB * 100)
             Dim graphicsInfo As String = GetGraphicsCardInfo()
 
             Select Case LanguageManager._selectedLanguage
@@ -886,7 +886,7 @@ Public Class SystemInfoForm
         End If
 
         Dim systemDrive As New DriveInfo(StringResources.GetString(616392802))
-        Dim diskFreePercent As Double = CDbl(systemDrive.AvailableFreeSpace) / CDbl(systemDrive.TotalSize) * 100
+        Dim diskFreePercent As Double = systemDrive.AvailableFreeSpace / systemDrive.TotalSize * 100
         If diskFreePercent > 30 Then
             score += 2
         ElseIf diskFreePercent > 15 Then
@@ -931,7 +931,7 @@ Public Class SystemInfoForm
         End If
 
         Dim systemDrive As New DriveInfo(StringResources.GetString(616392802))
-        Dim diskFreePercent As Double = CDbl(systemDrive.AvailableFreeSpace) / CDbl(systemDrive.TotalSize) * 100
+        Dim diskFreePercent As Double = systemDrive.AvailableFreeSpace / systemDrive.TotalSize * 100
         If diskFreePercent > 30 Then
             score += 2
         ElseIf diskFreePercent > 15 Then
