@@ -1432,14 +1432,14 @@ Public Class SystemInfoForm
 
         If ActiveForm IsNot Nothing Then
             MainForm.Panel1.Controls.Clear()
-            Dim ToolsOpt As New OptionsForm With {
+            Dim optionsPage As New OptionsForm With {
             .Dock = DockStyle.Fill,
             .TopLevel = False,
             .TopMost = True,
             .FormBorderStyle = FormBorderStyle.None
             }
-            MainForm.Panel1.Controls.Add(ToolsOpt)
-            ToolsOpt.Show()
+            MainForm.Panel1.Controls.Add(optionsPage)
+            optionsPage.Show()
         End If
     End Sub
 
