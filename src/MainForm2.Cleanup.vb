@@ -7,7 +7,7 @@ Partial Public Class MainForm2
     ''' Scans the temp folders synchronously on the UI thread, reports the count and size, and asks
     ''' before calling DeleteFilesAsync. With zero files found, no prompt is shown.
     ''' </summary>
-    Private Async Sub btnFullCleanup_Click(sender As Object, e As EventArgs) Handles CancelButton.Click
+    Private Async Sub OnFullCleanupClick(sender As Object, e As EventArgs) Handles FullCleanupButton.Click
         ChoiceIconF.Visible = False
         ChoiceIconJ.Visible = False
         ChoiceIconI.Visible = False

@@ -44,7 +44,7 @@ Partial Public NotInheritable Class MainForm2
         ChoiceIconF = New PictureBox()
         ChoiceIconH = New PictureBox()
         ChoiceIconI = New PictureBox()
-        CancelButton = New Button()
+        FullCleanupButton = New Button()
         ChoiceIconJ = New PictureBox()
         ContentIcon = New PictureBox()
         ContentCaption = New Label()
@@ -524,7 +524,7 @@ Partial Public NotInheritable Class MainForm2
         ContentPanel.Controls.Add(ChoiceIconF)
         ContentPanel.Controls.Add(ChoiceIconH)
         ContentPanel.Controls.Add(ChoiceIconI)
-        ContentPanel.Controls.Add(CancelButton)
+        ContentPanel.Controls.Add(FullCleanupButton)
         ContentPanel.Controls.Add(ChoiceIconJ)
         ContentPanel.Controls.Add(ContentIcon)
         ContentPanel.Controls.Add(ContentCaption)
@@ -574,21 +574,21 @@ Partial Public NotInheritable Class MainForm2
         ChoiceIconI.TabIndex = 321
         ChoiceIconI.TabStop = False
         ' 
-        ' CancelButton
+        ' FullCleanupButton
         ' 
-        CancelButton.BackColor = Color.Gray
-        CancelButton.FlatAppearance.BorderSize = 0
-        CancelButton.FlatStyle = FlatStyle.Flat
-        CancelButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        CancelButton.ForeColor = Color.White
-        CancelButton.Image = Resources2.GetBitmap067()
-        CancelButton.Location = New Point(50, 95)
-        CancelButton.Name = "Panel5"
-        CancelButton.Size = New Size(210, 40)
-        CancelButton.TabIndex = 309
-        CancelButton.Text = "485串口设置"
-        CancelButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        CancelButton.UseVisualStyleBackColor = False
+        FullCleanupButton.BackColor = Color.Gray
+        FullCleanupButton.FlatAppearance.BorderSize = 0
+        FullCleanupButton.FlatStyle = FlatStyle.Flat
+        FullCleanupButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        FullCleanupButton.ForeColor = Color.White
+        FullCleanupButton.Image = Resources2.GetBitmap067()
+        FullCleanupButton.Location = New Point(50, 95)
+        FullCleanupButton.Name = "FullCleanupButton"
+        FullCleanupButton.Size = New Size(210, 40)
+        FullCleanupButton.TabIndex = 309
+        FullCleanupButton.Text = "485串口设置"
+        FullCleanupButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        FullCleanupButton.UseVisualStyleBackColor = False
         ' 
         ' ChoiceIconJ
         ' 
@@ -1158,7 +1158,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents ChoiceIconF As PictureBox
     Friend WithEvents ChoiceIconH As PictureBox
     Friend WithEvents ChoiceIconI As PictureBox
-    Friend WithEvents CancelButton As Button
+    Friend WithEvents FullCleanupButton As Button
     Friend WithEvents ChoiceIconJ As PictureBox
     Friend WithEvents ContentIcon As PictureBox
     Friend WithEvents ContentCaption As Label

@@ -85,14 +85,14 @@ Partial Public NotInheritable Class MainForm2
                 ' Each block sets one button's tooltip. A language outside -1 to 6 leaves that
                 ' button without tooltip text.
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365982))
-                    Case 0 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365999))
-                    Case 1 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365598))
-                    Case 2 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365606))
-                    Case 3 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616365801))
-                    Case 4 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616364382))
-                    Case 5 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616364403))
-                    Case 6 : HintToolTip.SetToolTip(CancelButton, StringResources.GetString(616364334))
+                    Case -1 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616365982))
+                    Case 0 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616365999))
+                    Case 1 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616365598))
+                    Case 2 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616365606))
+                    Case 3 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616365801))
+                    Case 4 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616364382))
+                    Case 5 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616364403))
+                    Case 6 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616364334))
                 End Select
                 Select Case LanguageManager._selectedLanguage
                     Case -1 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364435))

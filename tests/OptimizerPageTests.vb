@@ -106,7 +106,7 @@ Public Class OptimizerPageTests
                    page.LogList.Items.Clear()
                    If answer = DialogResult.No Then setfsuid(65534)
                    Try
-                       Assert.Equal({"616309171"}, Ui.AnswerMessageBoxes(answer, Sub() page.CancelButton.PerformClick()))
+                       Assert.Equal({"616309171"}, Ui.AnswerMessageBoxes(answer, Sub() page.FullCleanupButton.PerformClick()))
                    Finally
                        setfsuid(0)
                    End Try
