@@ -37,7 +37,7 @@ Partial Public NotInheritable Class MainForm2
         DetailIconE = New PictureBox()
         DetailIcon = New PictureBox()
         DetailIconC = New PictureBox()
-        HelpButton = New Button()
+        WebsiteButton = New Button()
         OkButton = New Button()
         ContentPanel = New Panel()
         ChoiceIconG = New PictureBox()
@@ -484,21 +484,21 @@ Partial Public NotInheritable Class MainForm2
         DetailIconC.TabIndex = 342
         DetailIconC.TabStop = False
         ' 
-        ' HelpButton
+        ' WebsiteButton
         ' 
-        HelpButton.BackColor = Color.Gray
-        HelpButton.FlatAppearance.BorderSize = 0
-        HelpButton.FlatStyle = FlatStyle.Flat
-        HelpButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        HelpButton.ForeColor = Color.White
-        HelpButton.Image = Resources2.GetBitmap078()
-        HelpButton.Location = New Point(54, 54)
-        HelpButton.Name = "Panel18"
-        HelpButton.Size = New Size(200, 40)
-        HelpButton.TabIndex = 312
-        HelpButton.Text = "波特率设置"
-        HelpButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        HelpButton.UseVisualStyleBackColor = False
+        WebsiteButton.BackColor = Color.Gray
+        WebsiteButton.FlatAppearance.BorderSize = 0
+        WebsiteButton.FlatStyle = FlatStyle.Flat
+        WebsiteButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        WebsiteButton.ForeColor = Color.White
+        WebsiteButton.Image = Resources2.GetBitmap078()
+        WebsiteButton.Location = New Point(54, 54)
+        WebsiteButton.Name = "WebsiteButton"
+        WebsiteButton.Size = New Size(200, 40)
+        WebsiteButton.TabIndex = 312
+        WebsiteButton.Text = "波特率设置"
+        WebsiteButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        WebsiteButton.UseVisualStyleBackColor = False
         ' 
         ' OkButton
         ' 
@@ -996,7 +996,7 @@ Partial Public NotInheritable Class MainForm2
         StatusPanel.Controls.Add(StatusImage)
         StatusPanel.Controls.Add(StatusLabel)
         StatusPanel.Controls.Add(DetailIcon)
-        StatusPanel.Controls.Add(HelpButton)
+        StatusPanel.Controls.Add(WebsiteButton)
         StatusPanel.Controls.Add(OkButton)
         StatusPanel.Controls.Add(DetailIconC)
         StatusPanel.Location = New Point(20, 384)
@@ -1147,7 +1147,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents DetailIconE As PictureBox
     Friend WithEvents DetailIcon As PictureBox
     Friend WithEvents DetailIconC As PictureBox
-    Friend WithEvents HelpButton As Button
+    Friend WithEvents WebsiteButton As Button
     Friend WithEvents OkButton As Button
     Friend WithEvents ContentPanel As Panel
     Friend WithEvents ChoiceIconG As PictureBox

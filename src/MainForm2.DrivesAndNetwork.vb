@@ -383,7 +383,7 @@ Partial Public NotInheritable Class MainForm2
 
 
 
-    Private Sub OnOpenWebsiteClicked(sender As Object, e As EventArgs) Handles HelpButton.Click
+    Private Sub OnOpenWebsiteClicked(sender As Object, e As EventArgs) Handles WebsiteButton.Click
         Try
             ' UseShellExecute lets the shell open the URL with the default browser. A URL is not
             ' an executable path and cannot be started directly.

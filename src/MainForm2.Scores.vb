@@ -105,14 +105,14 @@ Partial Public NotInheritable Class MainForm2
                     Case 6 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364848))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616365047))
-                    Case 0 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364941))
-                    Case 1 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364634))
-                    Case 2 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364655))
-                    Case 3 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364545))
-                    Case 4 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364782))
-                    Case 5 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616364681))
-                    Case 6 : HintToolTip.SetToolTip(HelpButton, StringResources.GetString(616363328))
+                    Case -1 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616365047))
+                    Case 0 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616364941))
+                    Case 1 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616364634))
+                    Case 2 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616364655))
+                    Case 3 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616364545))
+                    Case 4 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616364782))
+                    Case 5 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616364681))
+                    Case 6 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616363328))
                 End Select
                 Select Case LanguageManager._selectedLanguage
                     Case -1 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363267))

@@ -152,7 +152,7 @@ Public Class OptimizerPageTests
     Public Sub WebsiteButtonWritesItsErrorLine()
         Ui.Run(Sub()
                    Dim page As MainForm2 = OpenOptimizer()
-                   page.HelpButton.PerformClick()
+                   page.WebsiteButton.PerformClick()
                    Assert.StartsWith("فشل في فتح الصفحة: ", Lines(page.LogList).Last())
                End Sub)
     End Sub
