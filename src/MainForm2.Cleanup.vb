@@ -154,7 +154,7 @@ Partial Public Class MainForm2
     ''' Runs the power utility in a child process and reports one value taken from its output. D is
     ''' shown as the in-progress icon.
     ''' </summary>
-    Private Async Sub btnDeepAnalysis_Click(sender As Object, e As EventArgs) Handles UndoButton.Click
+    Private Async Sub OnDeepAnalysisClick(sender As Object, e As EventArgs) Handles DeepAnalysisButton.Click
         DetailIconF.Visible = False
         DetailIconD.Visible = True
         DetailIconB.Visible = False

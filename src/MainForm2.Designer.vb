@@ -30,7 +30,7 @@ Partial Public NotInheritable Class MainForm2
         DetailIconF = New PictureBox()
         DetailIconB = New PictureBox()
         DetailIconD = New PictureBox()
-        UndoButton = New Button()
+        DeepAnalysisButton = New Button()
         CloseButton = New Button()
         SideIcon = New PictureBox()
         SideLabel = New Label()
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class MainForm2
         SidePanel.Controls.Add(DetailIconF)
         SidePanel.Controls.Add(DetailIconB)
         SidePanel.Controls.Add(DetailIconD)
-        SidePanel.Controls.Add(UndoButton)
+        SidePanel.Controls.Add(DeepAnalysisButton)
         SidePanel.Controls.Add(CloseButton)
         SidePanel.Controls.Add(SideIcon)
         SidePanel.Controls.Add(SideLabel)
@@ -399,21 +399,21 @@ Partial Public NotInheritable Class MainForm2
         DetailIconD.TabIndex = 336
         DetailIconD.TabStop = False
         ' 
-        ' UndoButton
+        ' DeepAnalysisButton
         ' 
-        UndoButton.BackColor = Color.Gray
-        UndoButton.FlatAppearance.BorderSize = 0
-        UndoButton.FlatStyle = FlatStyle.Flat
-        UndoButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        UndoButton.ForeColor = Color.White
-        UndoButton.Image = Resources2.GetBitmap078()
-        UndoButton.Location = New Point(50, 55)
-        UndoButton.Name = "Button7"
-        UndoButton.Size = New Size(200, 40)
-        UndoButton.TabIndex = 312
-        UndoButton.Text = "清除文本"
-        UndoButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        UndoButton.UseVisualStyleBackColor = False
+        DeepAnalysisButton.BackColor = Color.Gray
+        DeepAnalysisButton.FlatAppearance.BorderSize = 0
+        DeepAnalysisButton.FlatStyle = FlatStyle.Flat
+        DeepAnalysisButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        DeepAnalysisButton.ForeColor = Color.White
+        DeepAnalysisButton.Image = Resources2.GetBitmap078()
+        DeepAnalysisButton.Location = New Point(50, 55)
+        DeepAnalysisButton.Name = "DeepAnalysisButton"
+        DeepAnalysisButton.Size = New Size(200, 40)
+        DeepAnalysisButton.TabIndex = 312
+        DeepAnalysisButton.Text = "清除文本"
+        DeepAnalysisButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        DeepAnalysisButton.UseVisualStyleBackColor = False
         ' 
         ' CloseButton
         ' 
@@ -1137,7 +1137,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents DetailIconF As PictureBox
     Friend WithEvents DetailIconB As PictureBox
     Friend WithEvents DetailIconD As PictureBox
-    Friend WithEvents UndoButton As Button
+    Friend WithEvents DeepAnalysisButton As Button
     Friend WithEvents CloseButton As Button
     Friend WithEvents SideIcon As PictureBox
     Friend WithEvents SideLabel As Label

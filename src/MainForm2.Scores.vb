@@ -95,14 +95,14 @@ Partial Public NotInheritable Class MainForm2
                     Case 6 : HintToolTip.SetToolTip(FullCleanupButton, StringResources.GetString(616364334))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364435))
-                    Case 0 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364457))
-                    Case 1 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364155))
-                    Case 2 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364035))
-                    Case 3 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364241))
-                    Case 4 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364210))
-                    Case 5 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364871))
-                    Case 6 : HintToolTip.SetToolTip(UndoButton, StringResources.GetString(616364848))
+                    Case -1 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364435))
+                    Case 0 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364457))
+                    Case 1 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364155))
+                    Case 2 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364035))
+                    Case 3 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364241))
+                    Case 4 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364210))
+                    Case 5 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364871))
+                    Case 6 : HintToolTip.SetToolTip(DeepAnalysisButton, StringResources.GetString(616364848))
                 End Select
                 Select Case LanguageManager._selectedLanguage
                     Case -1 : HintToolTip.SetToolTip(WebsiteButton, StringResources.GetString(616365047))

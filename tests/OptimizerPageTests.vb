@@ -129,7 +129,7 @@ Public Class OptimizerPageTests
         Ui.Run(Sub()
                    Dim page As MainForm2 = OpenOptimizer()
                    page.LogList.Items.Clear()
-                   page.UndoButton.PerformClick()
+                   page.DeepAnalysisButton.PerformClick()
                    Assert.Equal({"616303976" & NL, "616303789" & NL}, Lines(page.LogList))
                    Assert.Equal("616304230", page.HeaderTitle.Text)
                    Assert.True(page.DetailIconF.Visible)
