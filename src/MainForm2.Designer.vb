@@ -38,7 +38,7 @@ Partial Public NotInheritable Class MainForm2
         DetailIcon = New PictureBox()
         DetailIconC = New PictureBox()
         WebsiteButton = New Button()
-        OkButton = New Button()
+        BenchmarkButton = New Button()
         ContentPanel = New Panel()
         ChoiceIconG = New PictureBox()
         ChoiceIconF = New PictureBox()
@@ -500,22 +500,22 @@ Partial Public NotInheritable Class MainForm2
         WebsiteButton.TextImageRelation = TextImageRelation.ImageBeforeText
         WebsiteButton.UseVisualStyleBackColor = False
         ' 
-        ' OkButton
+        ' BenchmarkButton
         ' 
-        OkButton.BackColor = Color.FromArgb(CByte(0), CByte(170), CByte(255))
-        OkButton.FlatAppearance.BorderSize = 0
-        OkButton.FlatStyle = FlatStyle.Flat
-        OkButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        OkButton.ForeColor = Color.White
-        OkButton.Image = Resources2.GetBitmap129()
-        OkButton.ImageAlign = ContentAlignment.MiddleLeft
-        OkButton.Location = New Point(54, 104)
-        OkButton.Name = "Panel17"
-        OkButton.Size = New Size(200, 40)
-        OkButton.TabIndex = 304
-        OkButton.Text = "数据设置："
-        OkButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        OkButton.UseVisualStyleBackColor = False
+        BenchmarkButton.BackColor = Color.FromArgb(CByte(0), CByte(170), CByte(255))
+        BenchmarkButton.FlatAppearance.BorderSize = 0
+        BenchmarkButton.FlatStyle = FlatStyle.Flat
+        BenchmarkButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        BenchmarkButton.ForeColor = Color.White
+        BenchmarkButton.Image = Resources2.GetBitmap129()
+        BenchmarkButton.ImageAlign = ContentAlignment.MiddleLeft
+        BenchmarkButton.Location = New Point(54, 104)
+        BenchmarkButton.Name = "BenchmarkButton"
+        BenchmarkButton.Size = New Size(200, 40)
+        BenchmarkButton.TabIndex = 304
+        BenchmarkButton.Text = "数据设置："
+        BenchmarkButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        BenchmarkButton.UseVisualStyleBackColor = False
         ' 
         ' ContentPanel
         ' 
@@ -997,7 +997,7 @@ Partial Public NotInheritable Class MainForm2
         StatusPanel.Controls.Add(StatusLabel)
         StatusPanel.Controls.Add(DetailIcon)
         StatusPanel.Controls.Add(WebsiteButton)
-        StatusPanel.Controls.Add(OkButton)
+        StatusPanel.Controls.Add(BenchmarkButton)
         StatusPanel.Controls.Add(DetailIconC)
         StatusPanel.Location = New Point(20, 384)
         StatusPanel.Name = "Panel11"
@@ -1148,7 +1148,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents DetailIcon As PictureBox
     Friend WithEvents DetailIconC As PictureBox
     Friend WithEvents WebsiteButton As Button
-    Friend WithEvents OkButton As Button
+    Friend WithEvents BenchmarkButton As Button
     Friend WithEvents ContentPanel As Panel
     Friend WithEvents ChoiceIconG As PictureBox
     ''' <summary>

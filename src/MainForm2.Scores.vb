@@ -125,14 +125,14 @@ Partial Public NotInheritable Class MainForm2
                     Case 6 : HintToolTip.SetToolTip(CloseButton, StringResources.GetString(616363869))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363796))
-                    Case 0 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363810))
-                    Case 1 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616364011))
-                    Case 2 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363944))
-                    Case 3 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363642))
-                    Case 4 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363723))
-                    Case 5 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616363754))
-                    Case 6 : HintToolTip.SetToolTip(OkButton, StringResources.GetString(616362331))
+                    Case -1 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616363796))
+                    Case 0 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616363810))
+                    Case 1 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616364011))
+                    Case 2 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616363944))
+                    Case 3 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616363642))
+                    Case 4 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616363723))
+                    Case 5 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616363754))
+                    Case 6 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616362331))
                 End Select
                 Select Case LanguageManager._selectedLanguage
                     Case -1 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362248))
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class MainForm2
         End Try
     End Sub
 
-    Private Sub OnBenchmarkClick(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click
+    Private Sub OnBenchmarkClick(ByVal sender As Object, ByVal e As EventArgs) Handles BenchmarkButton.Click
         ' Clearing first keeps only this run's result, since QueryDeviceScore adds at most one
         ' line.
         ChoiceList.Items.Clear()

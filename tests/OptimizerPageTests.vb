@@ -61,7 +61,7 @@ Public Class OptimizerPageTests
         Ui.Run(Sub()
                    Dim page As MainForm2 = OpenOptimizer()
                    page.ChoiceList.Items.Add("earlier")
-                   page.OkButton.PerformClick()
+                   page.BenchmarkButton.PerformClick()
                    AssertScoreLines(page)
                End Sub)
     End Sub
