@@ -72,7 +72,7 @@ Partial Public NotInheritable Class MainForm2
         LogList = New ListBox()
         HintToolTip = New ToolTip(_components)
         FooterIconF = New PictureBox()
-        ExitButton = New Button()
+        ClearLogButton = New Button()
         InfoLabelA = New Label()
         InfoLabelB = New Label()
         InfoLabelC = New Label()
@@ -888,21 +888,21 @@ Partial Public NotInheritable Class MainForm2
         FooterIconF.TabIndex = 330
         FooterIconF.TabStop = False
         ' 
-        ' ExitButton
+        ' ClearLogButton
         ' 
-        ExitButton.BackColor = Color.FromArgb(CByte(46), CByte(51), CByte(73))
-        ExitButton.FlatAppearance.BorderSize = 0
-        ExitButton.FlatStyle = FlatStyle.Flat
-        ExitButton.Font = New Font("Microsoft PhagsPa", 11.25F)
-        ExitButton.ForeColor = Color.FromArgb(CByte(0), CByte(126), CByte(249))
-        ExitButton.Image = Resources2.GetBitmap033()
-        ExitButton.ImeMode = ImeMode.NoControl
-        ExitButton.Location = New Point(618, 374)
-        ExitButton.Name = "MySend"
-        ExitButton.Size = New Size(50, 40)
-        ExitButton.TabIndex = 341
-        ExitButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        ExitButton.UseVisualStyleBackColor = False
+        ClearLogButton.BackColor = Color.FromArgb(CByte(46), CByte(51), CByte(73))
+        ClearLogButton.FlatAppearance.BorderSize = 0
+        ClearLogButton.FlatStyle = FlatStyle.Flat
+        ClearLogButton.Font = New Font("Microsoft PhagsPa", 11.25F)
+        ClearLogButton.ForeColor = Color.FromArgb(CByte(0), CByte(126), CByte(249))
+        ClearLogButton.Image = Resources2.GetBitmap033()
+        ClearLogButton.ImeMode = ImeMode.NoControl
+        ClearLogButton.Location = New Point(618, 374)
+        ClearLogButton.Name = "ClearLogButton"
+        ClearLogButton.Size = New Size(50, 40)
+        ClearLogButton.TabIndex = 341
+        ClearLogButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        ClearLogButton.UseVisualStyleBackColor = False
         ' 
         ' InfoLabelA
         ' 
@@ -1036,7 +1036,7 @@ Partial Public NotInheritable Class MainForm2
         Controls.Add(StatusPanel)
         Controls.Add(ToolPanel)
         Controls.Add(InfoLabelA)
-        Controls.Add(ExitButton)
+        Controls.Add(ClearLogButton)
         Controls.Add(InfoLabelC)
         Controls.Add(InfoLabelB)
         Controls.Add(LogList)
@@ -1189,7 +1189,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Friend WithEvents HintToolTip As ToolTip
     Friend WithEvents FooterIconF As PictureBox
-    Friend WithEvents ExitButton As Button
+    Friend WithEvents ClearLogButton As Button
     Friend WithEvents InfoLabelA As Label
     Friend WithEvents InfoLabelB As Label
     Friend WithEvents InfoLabelC As Label

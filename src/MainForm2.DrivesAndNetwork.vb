@@ -735,7 +735,7 @@ Partial Public NotInheritable Class MainForm2
         End Try
 
     End Sub
-    Private Sub OnClearClicked(sender As Object, e As EventArgs) Handles ExitButton.Click
+    Private Sub OnClearClicked(sender As Object, e As EventArgs) Handles ClearLogButton.Click
         LogList.Items.Clear()
         ' Refresh repaints the emptied list right away, before ListDrives runs.
         LogList.Refresh()

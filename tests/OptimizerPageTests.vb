@@ -140,7 +140,7 @@ Public Class OptimizerPageTests
     Public Sub DriveRefreshAndClearListEachReadyDrive()
         Ui.Run(Sub()
                    Dim page As MainForm2 = OpenOptimizer()
-                   For Each button As Button In {page.RefreshButton, page.ExitButton}
+                   For Each button As Button In {page.RefreshButton, page.ClearLogButton}
                        page.LogList.Items.Add("earlier")
                        button.PerformClick()
                        AssertDriveBlocks(Lines(page.LogList))
