@@ -144,7 +144,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnRefreshClicked(sender As Object, e As EventArgs) Handles RefreshButton.Click
+    Private Sub OnRefreshDrivesClick(sender As Object, e As EventArgs) Handles RefreshButton.Click
         ListDrives()
     End Sub
 

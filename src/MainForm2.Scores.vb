@@ -285,7 +285,7 @@ Partial Public NotInheritable Class MainForm2
         MainForm.StatusCaptionLabel.Text = StringResources.GetString(616361767)
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
+    Private Sub OnRerunChecksClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
         ' Refresh repaints the emptied list before RunLoadAsync starts.
         LogList.Items.Clear()
         LogList.Refresh()
