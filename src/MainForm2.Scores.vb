@@ -182,7 +182,7 @@ Partial Public NotInheritable Class MainForm2
                 End Select
 
                 AppendOutput(TextMemBox)
-                RunLoadAsync()
+                RunChecks()
             End If
         End If
     End Sub
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class MainForm2
     ''' <summary>
     ''' Runs the page's checks, from Load and again from Refresh.
     ''' </summary>
-    Private Sub RunLoadAsync()
+    Private Sub RunChecks()
         ' Both scores run on the UI thread inside Load, so the window is not shown until
         ' the 50 MB write and read have finished.
         Dim deviceScore As Integer = QueryDeviceScore()
@@ -286,10 +286,10 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub OnRerunChecksClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
-        ' Refresh repaints the emptied list before RunLoadAsync starts.
+        ' Refresh repaints the emptied list before RunChecks starts.
         LogList.Items.Clear()
         LogList.Refresh()
-        RunLoadAsync()
+        RunChecks()
     End Sub
 
     ''' <summary>
