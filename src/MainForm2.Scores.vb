@@ -198,10 +198,10 @@ Partial Public NotInheritable Class MainForm2
 
         ' Integer division rounds down, so 30 and 75 give 52. With a device score of 30,
         ' 50 or 90 and a disk score of 0 to 100, the result lies between 15 and 95.
-        Dim midMemScore As Integer = (deviceScore + diskScore) \ 2
+        Dim midScore As Integer = (deviceScore + diskScore) \ 2
 
         CheckWmiStatus()
-        ReportProgress(midMemScore)
+        ReportProgress(midScore)
         CheckNetworkStatus()
         ReadNetworkConfig()
         UpdateDriveTotals()
