@@ -527,7 +527,7 @@ Partial Public NotInheritable Class MainForm2
         ' These are reset on every run so that a previous check does not suppress this run's
         ' "active" lines.
         _ethernetReported = False
-        _isBusy = False
+        _wifiReported = False
         ' FooterIconE is shown as the starting state. It is hidden once any qualifying adapter is
         ' examined or the ping finishes. If an exception occurs before either happens, it stays
         ' visible.
@@ -543,7 +543,7 @@ Partial Public NotInheritable Class MainForm2
 
                 ' The "active Wi-Fi" line is added only for the first wireless adapter that is up.
                 ' The name line further down is still added for every wireless adapter.
-                If nic.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 And _isBusy = False Then
+                If nic.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 And _wifiReported = False Then
 
 
                     Select Case LanguageManager._selectedLanguage
@@ -567,7 +567,7 @@ Partial Public NotInheritable Class MainForm2
                             ItemList.Items.Add(("Aveti o retea activa WI-FI"))
 
                     End Select
-                    _isBusy = True
+                    _wifiReported = True
                 End If
 
                 If nic.NetworkInterfaceType = NetworkInterfaceType.Ethernet And _ethernetReported = False Then

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class MainForm2
     Dim _totalRecords As Integer = 0
 
     Private _ethernetReported As Boolean
-    Private _isBusy As Boolean
+    Private _wifiReported As Boolean
     ''' <summary>
     ''' Stays Nothing until a list is assigned, so check it before iterating.
     ''' </summary>
