@@ -7,7 +7,7 @@ Partial Public NotInheritable Class MainForm2
     ''' Adds one colour-rated percentage line and shows the matching icon. The bands are under 40,
     ''' 40 to 59, 60 to 79, and 80 or more, and every language uses the same boundaries.
     ''' </summary>
-    Private Sub ReportProgress(filterValue As Integer)
+    Private Sub AddScoreLine(filterValue As Integer)
         ' Processes pending window messages first so the form keeps repainting when this is called
         ' repeatedly from a longer loop.
         Application.DoEvents()
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class MainForm2
                 ' Determine recommendation for this drive
                 driveRecommendation = String.Empty ' Initialize to empty string
                 ' These thresholds (20 and 60) are separate from the colour bands in
-                ' ReportProgress (40, 60 and 80). For example, 250,000,000,000 bytes free out of
+                ' AddScoreLine (40, 60 and 80). For example, 250,000,000,000 bytes free out of
                 ' 1,000,204,886,016 is 24.995%, which rounds to 25 and selects the middle message.
                 If freeSpacePercentage < 20 Then
                     driveRecommendation = "نفاد مساحة النظام - يجب حذف المزيد من الملفات"

@@ -201,7 +201,7 @@ Partial Public NotInheritable Class MainForm2
         Dim midScore As Integer = (deviceScore + diskScore) \ 2
 
         CheckWmiStatus()
-        ReportProgress(midScore)
+        AddScoreLine(midScore)
         CheckNetworkStatus()
         ReadNetworkConfig()
         UpdateDriveTotals()
@@ -327,7 +327,7 @@ Partial Public NotInheritable Class MainForm2
         Dim deviceScore As Integer = QueryDeviceScore()
         Dim diskScore As Integer = MeasureDiskSpeed()
         Dim midScore As Integer = (deviceScore + diskScore) \ 2
-        ReportProgress(midScore)
+        AddScoreLine(midScore)
     End Sub
 
     ''' <summary>
