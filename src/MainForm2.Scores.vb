@@ -7,9 +7,9 @@ Partial Public NotInheritable Class MainForm2
     Public Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The value must be stored in _selectedLanguage before anything below runs, because every
         ' Select Case in this form reads the field, not the local.
-        Dim intLanguage As Integer = LanguageManager.LoadSavedLanguage()
-        LanguageManager._selectedLanguage = intLanguage
-        LanguageManager.ApplyLanguage(Me, intLanguage)
+        Dim savedLanguage As Integer = LanguageManager.LoadSavedLanguage()
+        LanguageManager._selectedLanguage = savedLanguage
+        LanguageManager.ApplyLanguage(Me, savedLanguage)
 
         ' The colour is set before the admin check, so it applies in both branches.
         MainForm.HeaderLabel.ForeColor = Color.Aqua
