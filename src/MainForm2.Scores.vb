@@ -401,9 +401,9 @@ Partial Public NotInheritable Class MainForm2
             sw.Stop()
 
 
-            ' Despite the name this is a rate, not a time. Fifty megabytes divided by seconds
+            ' This is a rate, not a time. Fifty megabytes divided by seconds
             ' gives MB/s, so 50 MB written in 0.25 s gives 200.
-            Dim writeTime As Double = 50 / sw.Elapsed.TotalSeconds
+            Dim writeRate As Double = 50 / sw.Elapsed.TotalSeconds
 
             sw.Restart()
             Using fs As New FileStream(tempFile, FileMode.Open, FileAccess.Read, FileShare.None)
@@ -418,7 +418,7 @@ Partial Public NotInheritable Class MainForm2
 
 
             ' The same 50 MB are read back, so this is also MB/s.
-            Dim readTime As Double = 50 / sw.Elapsed.TotalSeconds
+            Dim readRate As Double = 50 / sw.Elapsed.TotalSeconds
 
 
             File.Delete(tempFile)
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class MainForm2
             ' MB/s give 600 / 6 = 100, and write 60 and read 120 give 30. CInt rounds to the
             ' nearest integer, with halves going to the even one. A zero elapsed time gives
             ' Infinity, which the cap turns into 100.
-            Dim score As Integer = CInt(Math.Min(100, (readTime + writeTime) / 6))
+            Dim score As Integer = CInt(Math.Min(100, (readRate + writeRate) / 6))
             Return score
         Catch
             ' Any exception, from creating the temp file to deleting it, gives the neutral 50, the
