@@ -428,8 +428,7 @@ Partial Public NotInheritable Class MainForm2
             ' MB/s give 600 / 6 = 100, and write 60 and read 120 give 30. CInt rounds to the
             ' nearest integer, with halves going to the even one. A zero elapsed time gives
             ' Infinity, which the cap turns into 100.
-            Dim score As Integer = CInt(Math.Min(100, (readRate + writeRate) / 6))
-            Return score
+            Return CInt(Math.Min(100, (readRate + writeRate) / 6))
         Catch
             ' Any exception, from creating the temp file to deleting it, gives the neutral 50, the
             ' same fallback value QueryDeviceScore uses. A test file already made is deleted first,
