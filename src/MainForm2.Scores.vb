@@ -337,7 +337,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Function QueryDeviceScore() As Integer
         Try
-            Using DiskDrive As New ManagementObjectSearcher(StringResources.GetString(616361719), StringResources.GetString(616361702)), diskDrives As ManagementObjectCollection = DiskDrive.Get
+            Using diskDriveSearcher As New ManagementObjectSearcher(StringResources.GetString(616361719), StringResources.GetString(616361702)), diskDrives As ManagementObjectCollection = diskDriveSearcher.Get
                 For Each queryObjectDiskDrive As ManagementObject In diskDrives
                     If CBool(queryObjectDiskDrive(StringResources.GetString(616361910))) Then
                         Select Case LanguageManager._selectedLanguage
