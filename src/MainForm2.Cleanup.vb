@@ -160,7 +160,7 @@ Partial Public Class MainForm2
         DetailIconB.Visible = False
 
         Try
-            Dim sx As String
+            Dim powerUtilityPath As String
 
             Dim selectedPlan As String = String.Empty
             Select Case LanguageManager._selectedLanguage
@@ -186,13 +186,13 @@ Partial Public Class MainForm2
             ' Only the folder segment depends on process bitness; the executable name is the same
             ' in both branches.
             If System.Environment.Is64BitProcess Then
-                sx = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), StringResources.acl(616303772), StringResources.acl(616303755))
+                powerUtilityPath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), StringResources.acl(616303772), StringResources.acl(616303755))
             Else
-                sx = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), StringResources.acl(616303805), StringResources.acl(616303755))
+                powerUtilityPath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), StringResources.acl(616303805), StringResources.acl(616303755))
             End If
             ' If the executable is missing, nothing is run, icon F is shown, and the method
             ' returns before the trailing currentpath message.
-            If Not File.Exists(sx) Then
+            If Not File.Exists(powerUtilityPath) Then
                 Dim msx As String = String.Empty
                 Select Case LanguageManager._selectedLanguage
                     Case -1
@@ -241,7 +241,7 @@ Partial Public Class MainForm2
             ' output. The exit code is not read, and only standard output is captured.
             Dim output As String = Await Task.Run(Function()
                                                       Dim psi As New ProcessStartInfo() With {
-                                                          .FileName = sx,
+                                                          .FileName = powerUtilityPath,
                                                           .Arguments = StringResources.acl(616304241),
                                                           .UseShellExecute = False,
                                                           .RedirectStandardOutput = True,
