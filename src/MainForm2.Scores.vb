@@ -77,10 +77,10 @@ Partial Public NotInheritable Class MainForm2
                 tooltip.InitialDelay = 300
                 tooltip.ReshowDelay = 200
                 tooltip.ShowAlways = True
-                ' With OwnerDraw set, the tip is painted by SystemInfoForm2's Toolbubble, which is
-                ' attached on the next line.
+                ' With OwnerDraw set, the tip is painted by SystemInfoForm2's DrawRoundedToolTip, which
+                ' is attached on the next line.
                 tooltip.OwnerDraw = True
-                AddHandler HintToolTip.Draw, New DrawToolTipEventHandler(AddressOf SystemInfoForm2.Toolbubble)
+                AddHandler HintToolTip.Draw, New DrawToolTipEventHandler(AddressOf SystemInfoForm2.DrawRoundedToolTip)
 
                 ' Each block sets one button's tooltip. A language outside -1 to 6 leaves that
                 ' button without tooltip text.

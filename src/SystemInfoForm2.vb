@@ -41,8 +41,8 @@ Public NotInheritable Class SystemInfoForm2
         ' page shows nothing and the options page replaces it.
         If MainForm.HasAdminRights Then
 
-            ' OwnerDraw is set to True below, so the bubbles are drawn by Toolbubble through the
-            ' Draw handler attached further down.
+            ' OwnerDraw is set to True below, so the bubbles are drawn by DrawRoundedToolTip through
+            ' the Draw handler attached further down.
             HoverTips.IsBalloon = True
             HoverTips.ToolTipIcon = ToolTipIcon.None
             HoverTips.BackColor = Color.White
@@ -69,7 +69,7 @@ Public NotInheritable Class SystemInfoForm2
             PrinterIconA.Visible = False
             ' Load runs once per form instance, so this handler is attached once. Attaching it
             ' again would make each tooltip paint twice.
-            AddHandler HoverTips.Draw, AddressOf Toolbubble
+            AddHandler HoverTips.Draw, AddressOf DrawRoundedToolTip
             Select Case LanguageManager._selectedLanguage
                 Case -1
                     HoverTips.SetToolTip(BatteryRefreshButton, $"Полный список о системе (кнопка)")
@@ -1285,7 +1285,7 @@ TryElevatedRegedit:
     ''' <summary>
     ''' Paints each tooltip as a white rounded rectangle with a light gray border and black text.
     ''' </summary>
-    Friend Shared Sub Toolbubble(sender As Object, e As DrawToolTipEventArgs)
+    Friend Shared Sub DrawRoundedToolTip(sender As Object, e As DrawToolTipEventArgs)
         Dim g As Graphics = e.Graphics
         Dim rect As Rectangle = e.Bounds
         Dim radius As Integer = 6
