@@ -75,9 +75,9 @@ Partial Class SystemInfoForm
         Me.DiskPanel = New System.Windows.Forms.Panel()
         Me.DiskIcon = New System.Windows.Forms.PictureBox()
         Me.DiskStatusLabel = New System.Windows.Forms.Label()
-        Me.MemoryOkIcon = New System.Windows.Forms.PictureBox()
+        Me.HealthBestIcon = New System.Windows.Forms.PictureBox()
         Me.DiskSubtitleLabel = New System.Windows.Forms.Label()
-        Me.CpuOkIcon = New System.Windows.Forms.PictureBox()
+        Me.HealthGoodIcon = New System.Windows.Forms.PictureBox()
         Me.DiskTitleLabel = New System.Windows.Forms.Label()
         Me.NetworkScanButton = New System.Windows.Forms.Button()
         Me.StatusIconFour = New System.Windows.Forms.PictureBox()
@@ -111,8 +111,8 @@ Partial Class SystemInfoForm
         CType(Me.CpuIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DiskPanel.SuspendLayout()
         CType(Me.DiskIcon, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.MemoryOkIcon, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CpuOkIcon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HealthBestIcon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HealthGoodIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusIconFour, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusIconSix, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusIconFive, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -678,9 +678,9 @@ Partial Class SystemInfoForm
         Me.DiskPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.DiskPanel.Controls.Add(Me.DiskIcon)
         Me.DiskPanel.Controls.Add(Me.DiskStatusLabel)
-        Me.DiskPanel.Controls.Add(Me.MemoryOkIcon)
+        Me.DiskPanel.Controls.Add(Me.HealthBestIcon)
         Me.DiskPanel.Controls.Add(Me.DiskSubtitleLabel)
-        Me.DiskPanel.Controls.Add(Me.CpuOkIcon)
+        Me.DiskPanel.Controls.Add(Me.HealthGoodIcon)
         Me.DiskPanel.Controls.Add(Me.DiskTitleLabel)
         Me.DiskPanel.Controls.Add(Me.NetworkScanButton)
         Me.DiskPanel.Controls.Add(Me.StatusIconFour)
@@ -713,15 +713,15 @@ Partial Class SystemInfoForm
         Me.DiskStatusLabel.TabIndex = 331
         Me.DiskStatusLabel.Text = StringResources.GetString(616397663)
         '
-        'MemoryOkIcon
+        'HealthBestIcon
         '
-        Me.MemoryOkIcon.Image = Resources2.GetBitmap035()
-        Me.MemoryOkIcon.Location = New System.Drawing.Point(313, 10)
-        Me.MemoryOkIcon.Name = StringResources.GetString(616395979)
-        Me.MemoryOkIcon.Size = New System.Drawing.Size(32, 32)
-        Me.MemoryOkIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.MemoryOkIcon.TabIndex = 352
-        Me.MemoryOkIcon.TabStop = False
+        Me.HealthBestIcon.Image = Resources2.GetBitmap035()
+        Me.HealthBestIcon.Location = New System.Drawing.Point(313, 10)
+        Me.HealthBestIcon.Name = StringResources.GetString(616395979)
+        Me.HealthBestIcon.Size = New System.Drawing.Size(32, 32)
+        Me.HealthBestIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.HealthBestIcon.TabIndex = 352
+        Me.HealthBestIcon.TabStop = False
         '
         'DiskSubtitleLabel
         '
@@ -735,15 +735,15 @@ Partial Class SystemInfoForm
         Me.DiskSubtitleLabel.Size = New System.Drawing.Size(0, 32)
         Me.DiskSubtitleLabel.TabIndex = 14
         '
-        'CpuOkIcon
+        'HealthGoodIcon
         '
-        Me.CpuOkIcon.Image = Resources2.GetBitmap034()
-        Me.CpuOkIcon.Location = New System.Drawing.Point(275, 10)
-        Me.CpuOkIcon.Name = StringResources.GetString(616396002)
-        Me.CpuOkIcon.Size = New System.Drawing.Size(32, 32)
-        Me.CpuOkIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.CpuOkIcon.TabIndex = 351
-        Me.CpuOkIcon.TabStop = False
+        Me.HealthGoodIcon.Image = Resources2.GetBitmap034()
+        Me.HealthGoodIcon.Location = New System.Drawing.Point(275, 10)
+        Me.HealthGoodIcon.Name = StringResources.GetString(616396002)
+        Me.HealthGoodIcon.Size = New System.Drawing.Size(32, 32)
+        Me.HealthGoodIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.HealthGoodIcon.TabIndex = 351
+        Me.HealthGoodIcon.TabStop = False
         '
         'DiskTitleLabel
         '
@@ -901,8 +901,8 @@ Partial Class SystemInfoForm
         Me.DiskPanel.ResumeLayout(False)
         Me.DiskPanel.PerformLayout()
         CType(Me.DiskIcon, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MemoryOkIcon, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CpuOkIcon, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HealthBestIcon, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HealthGoodIcon, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusIconFour, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusIconSix, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusIconFive, System.ComponentModel.ISupportInitialize).EndInit()
@@ -964,8 +964,8 @@ Partial Class SystemInfoForm
     Friend WithEvents OpenLinkButton As System.Windows.Forms.Button
     Friend WithEvents LogListBox As System.Windows.Forms.ListBox
     Friend WithEvents NetworkScanButton As System.Windows.Forms.Button
-    Friend WithEvents MemoryOkIcon As System.Windows.Forms.PictureBox
-    Friend WithEvents CpuOkIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents HealthBestIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents HealthGoodIcon As System.Windows.Forms.PictureBox
     Friend WithEvents StatusIconFour As System.Windows.Forms.PictureBox
     Friend WithEvents StatusIconFive As System.Windows.Forms.PictureBox
     Friend WithEvents StatusIconSix As System.Windows.Forms.PictureBox

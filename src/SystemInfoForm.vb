@@ -100,8 +100,8 @@ Public Class SystemInfoForm
         StatusIconFour.Visible = False
         StatusIconSix.Visible = False
         StatusIconFive.Visible = False
-        CpuOkIcon.Visible = False
-        MemoryOkIcon.Visible = False
+        HealthGoodIcon.Visible = False
+        HealthBestIcon.Visible = False
 
         If Not MainForm.HasAdminRights Then
             MainForm.StatusTextLabel.Text = StringResources.GetString(616395545)
@@ -904,11 +904,11 @@ Public Class SystemInfoForm
         If score >= 6 AndAlso score <= 7 Then
             AddLogLine(StringResources.GetString(616384673))
             DiskStatusLabel.Text = StringResources.GetString(616384673)
-            MemoryOkIcon.Visible = True
+            HealthBestIcon.Visible = True
         ElseIf score >= 4 AndAlso score <= 5 Then
             AddLogLine(StringResources.GetString(616385356))
             DiskStatusLabel.Text = StringResources.GetString(616385356)
-            CpuOkIcon.Visible = True
+            HealthGoodIcon.Visible = True
         ElseIf score >= 2 AndAlso score <= 3 Then
             AddLogLine(StringResources.GetString(616385394))
             DiskStatusLabel.Text = StringResources.GetString(616385394)
@@ -946,8 +946,8 @@ Public Class SystemInfoForm
             score += 2
         End If
 
-        MemoryOkIcon.Visible = False
-        CpuOkIcon.Visible = False
+        HealthBestIcon.Visible = False
+        HealthGoodIcon.Visible = False
         StatusIconFive.Visible = False
         StatusIconSix.Visible = False
 
@@ -956,11 +956,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616384673))
                     DiskStatusLabel.Text = StringResources.GetString(616384673)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385356))
                     DiskStatusLabel.Text = StringResources.GetString(616385356)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385394))
                     DiskStatusLabel.Text = StringResources.GetString(616385394)
@@ -974,11 +974,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385281))
                     DiskStatusLabel.Text = StringResources.GetString(616385281)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385312))
                     DiskStatusLabel.Text = StringResources.GetString(616385312)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385482))
                     DiskStatusLabel.Text = StringResources.GetString(616385482)
@@ -992,11 +992,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385435))
                     DiskStatusLabel.Text = StringResources.GetString(616385435)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385413))
                     DiskStatusLabel.Text = StringResources.GetString(616385413)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385451))
                     DiskStatusLabel.Text = StringResources.GetString(616385451)
@@ -1010,11 +1010,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385144))
                     DiskStatusLabel.Text = StringResources.GetString(616385144)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385127))
                     DiskStatusLabel.Text = StringResources.GetString(616385127)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385024))
                     DiskStatusLabel.Text = StringResources.GetString(616385024)
@@ -1028,11 +1028,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616385232))
                     DiskStatusLabel.Text = StringResources.GetString(616385232)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616385263))
                     DiskStatusLabel.Text = StringResources.GetString(616385263)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616385154))
                     DiskStatusLabel.Text = StringResources.GetString(616385154)
@@ -1046,11 +1046,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616383868))
                     DiskStatusLabel.Text = StringResources.GetString(616383868)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616383841))
                     DiskStatusLabel.Text = StringResources.GetString(616383841)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616383766))
                     DiskStatusLabel.Text = StringResources.GetString(616383766)
@@ -1064,11 +1064,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616383778))
                     DiskStatusLabel.Text = StringResources.GetString(616383778)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616383899))
                     DiskStatusLabel.Text = StringResources.GetString(616383899)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616383578))
                     DiskStatusLabel.Text = StringResources.GetString(616383578)
@@ -1082,11 +1082,11 @@ Public Class SystemInfoForm
                 If score >= 6 AndAlso score <= 7 Then
                     AddLogLine(StringResources.GetString(616383706))
                     DiskStatusLabel.Text = StringResources.GetString(616383706)
-                    MemoryOkIcon.Visible = True
+                    HealthBestIcon.Visible = True
                 ElseIf score >= 4 AndAlso score <= 5 Then
                     AddLogLine(StringResources.GetString(616383735))
                     DiskStatusLabel.Text = StringResources.GetString(616383735)
-                    CpuOkIcon.Visible = True
+                    HealthGoodIcon.Visible = True
                 ElseIf score >= 2 AndAlso score <= 3 Then
                     AddLogLine(StringResources.GetString(616383626))
                     DiskStatusLabel.Text = StringResources.GetString(616383626)
