@@ -24,7 +24,7 @@ Partial Public NotInheritable Class MainForm2
         InfoLabelE = New Label()
         InfoLabelF = New Label()
         RefreshButton = New Button()
-        ApplyButton = New Button()
+        RerunChecksButton = New Button()
         HeaderTitle = New Label()
         SidePanel = New Panel()
         DetailIconF = New PictureBox()
@@ -325,23 +325,23 @@ Partial Public NotInheritable Class MainForm2
         RefreshButton.TextImageRelation = TextImageRelation.ImageBeforeText
         RefreshButton.UseVisualStyleBackColor = False
         ' 
-        ' ApplyButton
+        ' RerunChecksButton
         ' 
-        ApplyButton.BackColor = Color.Gray
-        ApplyButton.FlatAppearance.BorderSize = 0
-        ApplyButton.FlatStyle = FlatStyle.Flat
-        ApplyButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        ApplyButton.ForeColor = Color.White
-        ApplyButton.Image = Resources2.GetBitmap064()
-        ApplyButton.ImageAlign = ContentAlignment.MiddleLeft
-        ApplyButton.Location = New Point(12, 548)
-        ApplyButton.Name = "Button1"
-        ApplyButton.Size = New Size(150, 40)
-        ApplyButton.TabIndex = 306
-        ApplyButton.Text = "文本显示"
-        ApplyButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        ApplyButton.UseVisualStyleBackColor = False
-        ApplyButton.Visible = False
+        RerunChecksButton.BackColor = Color.Gray
+        RerunChecksButton.FlatAppearance.BorderSize = 0
+        RerunChecksButton.FlatStyle = FlatStyle.Flat
+        RerunChecksButton.Font = New Font("Microsoft PhagsPa", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        RerunChecksButton.ForeColor = Color.White
+        RerunChecksButton.Image = Resources2.GetBitmap064()
+        RerunChecksButton.ImageAlign = ContentAlignment.MiddleLeft
+        RerunChecksButton.Location = New Point(12, 548)
+        RerunChecksButton.Name = "RerunChecksButton"
+        RerunChecksButton.Size = New Size(150, 40)
+        RerunChecksButton.TabIndex = 306
+        RerunChecksButton.Text = "文本显示"
+        RerunChecksButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        RerunChecksButton.UseVisualStyleBackColor = False
+        RerunChecksButton.Visible = False
         ' 
         ' HeaderTitle
         ' 
@@ -1043,7 +1043,7 @@ Partial Public NotInheritable Class MainForm2
         Controls.Add(FooterCaption)
         Controls.Add(FooterIconF)
         Controls.Add(FooterPanel)
-        Controls.Add(ApplyButton)
+        Controls.Add(RerunChecksButton)
         Controls.Add(ListPanel)
         Controls.Add(HeaderPanel)
         Controls.Add(SidePanel)
@@ -1131,7 +1131,7 @@ Partial Public NotInheritable Class MainForm2
     ''' <summary>
     ''' Starts hidden and is shown only if code sets Visible.
     ''' </summary>
-    Friend WithEvents ApplyButton As Button
+    Friend WithEvents RerunChecksButton As Button
     Friend WithEvents HeaderTitle As Label
     Friend WithEvents SidePanel As Panel
     Friend WithEvents DetailIconF As PictureBox

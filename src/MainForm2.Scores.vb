@@ -135,14 +135,14 @@ Partial Public NotInheritable Class MainForm2
                     Case 6 : HintToolTip.SetToolTip(BenchmarkButton, StringResources.GetString(616362331))
                 End Select
                 Select Case LanguageManager._selectedLanguage
-                    Case -1 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362248))
-                    Case 0 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362278))
-                    Case 1 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362480))
-                    Case 2 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362379))
-                    Case 3 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362407))
-                    Case 4 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362004))
-                    Case 5 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362045))
-                    Case 6 : HintToolTip.SetToolTip(ApplyButton, StringResources.GetString(616362228))
+                    Case -1 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362248))
+                    Case 0 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362278))
+                    Case 1 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362480))
+                    Case 2 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362379))
+                    Case 3 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362407))
+                    Case 4 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362004))
+                    Case 5 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362045))
+                    Case 6 : HintToolTip.SetToolTip(RerunChecksButton, StringResources.GetString(616362228))
                 End Select
                 Select Case LanguageManager._selectedLanguage
                     Case -1 : HintToolTip.SetToolTip(RefreshButton, StringResources.GetString(616362169))
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class MainForm2
         MainForm.StatusCaptionLabel.Text = StringResources.GetString(616361767)
     End Sub
 
-    Private Sub OnRerunChecksClick(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
+    Private Sub OnRerunChecksClick(ByVal sender As Object, ByVal e As EventArgs) Handles RerunChecksButton.Click
         ' Refresh repaints the emptied list before RunChecks starts.
         LogList.Items.Clear()
         LogList.Refresh()

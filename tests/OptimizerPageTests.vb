@@ -66,7 +66,7 @@ Public Class OptimizerPageTests
                End Sub)
     End Sub
 
-    ''' <summary>Its designer hides ApplyButton and nothing shows it: the test shows it to click it.</summary>
+    ''' <summary>Its designer hides RerunChecksButton and nothing shows it: the test shows it to click it.</summary>
     <Fact>
     Public Sub RefreshRunsTheChecksAgain()
         Ui.Run(Sub()
@@ -75,8 +75,8 @@ Public Class OptimizerPageTests
                    Dim items As String() = Lines(page.ItemList)
                    page.LogList.Items.Add("earlier")
                    page.ItemList.Items.Clear()
-                   page.ApplyButton.Visible = True
-                   page.ApplyButton.PerformClick()
+                   page.RerunChecksButton.Visible = True
+                   page.RerunChecksButton.PerformClick()
                    Assert.Equal(log, Lines(page.LogList))
                    Assert.Equal(items, Lines(page.ItemList))
                    Assert.Equal(4, page.ChoiceList.Items.Count)
